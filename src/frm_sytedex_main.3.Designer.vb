@@ -1,0 +1,65 @@
+Partial Class frm_sytedex_main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel_Main As System.Windows.Forms.Panel
+    Friend WithEvents Panel_SB As System.Windows.Forms.Panel
+    Friend WithEvents Label_SB_CalcMode As System.Windows.Forms.Label
+    Friend WithEvents Label_SB_DateTime As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ToolTip_Label_W As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Button_MainCalc_5 As System.Windows.Forms.Button
+    Friend WithEvents Button_MainCalc_6 As System.Windows.Forms.Button
+    Friend WithEvents Panel_Input As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Input1 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Input1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Input1 As System.Windows.Forms.Label
+    Friend WithEvents Label_Head_Input As System.Windows.Forms.Label
+    Friend WithEvents Panel_Input8 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Input8 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Input8 As System.Windows.Forms.Label
+    Friend WithEvents Panel_Input7 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Input7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Input7 As System.Windows.Forms.Label
+    Friend WithEvents Panel_Input6 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Input6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Input6 As System.Windows.Forms.Label
+    Friend WithEvents Panel_Input5 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Input5 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Input5 As System.Windows.Forms.Label
+    Friend WithEvents Panel_Input4 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Input4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Input4 As System.Windows.Forms.Label
+    Friend WithEvents Panel_Input3 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Input3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Input3 As System.Windows.Forms.Label
+    Friend WithEvents Panel_Input2 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox_Input2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Input2 As System.Windows.Forms.Label
+    Friend WithEvents Panel_GFX_Input As System.Windows.Forms.Panel
+    Friend WithEvents Panel_Results As System.Windows.Forms.Panel
+    Friend WithEvents Label_Head_Results As System.Windows.Forms.Label
+    Friend WithEvents DGV_Results As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel_Result_GFX As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox_Result_GFX As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_Head_Result_GFX As System.Windows.Forms.Label
+    Friend WithEvents Panel_ButtonBar As System.Windows.Forms.Panel
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents Button_Calc As System.Windows.Forms.Button
+    Friend WithEvents Button_XCalc As System.Windows.Forms.Button
+    Friend WithEvents Button_MainCalc_GZF As System.Windows.Forms.Button
+    Friend WithEvents Panel_Dec As System.Windows.Forms.Panel
+    Friend WithEvents lbl_Dec As System.Windows.Forms.Label
+    Friend WithEvents btn_Dec_Minus As System.Windows.Forms.Button
+    Friend WithEvents btn_Dec_Plus As System.Windows.Forms.Button
+    Friend WithEvents Panel_TB_MainCalc_Sub3 As System.Windows.Forms.Panel
+    Friend WithEvents Button_PrintProject As System.Windows.Forms.Button
+    Friend WithEvents Label_TB_MainCalc_Sub3_Separator As System.Windows.Forms.Label
+    Friend WithEvents Button_CopyProject As System.Windows.Forms.Button
+    Friend WithEvents Label_TB_MainCalc_Sub3 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox_TrafficLight As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_SB_Stopwatch As System.Windows.Forms.Label
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Label_SB_ResultCount As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frm_sytedex_main
+    Inherits System.Windows.Forms.Form
+
+End Class
