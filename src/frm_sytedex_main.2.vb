@@ -7,7 +7,6 @@ Partial Public Class frm_sytedex_main
 #End Region
 
 #Region ":: APIs"
-    Private Const WM_NCLBUTTONDOWN As Integer = 161
 #End Region
 
 #Region ":: Form Load, Init"
@@ -24,7 +23,7 @@ Partial Public Class frm_sytedex_main
         Dim bShareware As Boolean = True ' TRUE: sytedex Shareware/False: Full Version
 
         ' Relative paths used later resolve against the program folder.
-        ChDrive(Application.StartupPath)            ' Current Drive = Application.Startup Pat (WorkPath)
+        If Mid(Application.StartupPath, 2, 1) = ":" Then ChDrive(Application.StartupPath) ' Current Drive = Application.Startup Pat (WorkPath)
         ChDir(Application.StartupPath)              ' Current Directory = Application.Startup Path (WorkPath)
         sVC_Version = Application.ProductVersion    ' Visual Basic Version (sytedex) = Assembly Version
         ' The local choice is copied to the module flag, which the licence checks below read.

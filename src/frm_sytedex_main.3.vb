@@ -417,6 +417,14 @@ errX4:
         MsgBox( sLX_MSG(109, 2), MsgBoxStyle.Information,sLX_MSG(109, 1))
 
     End Sub
+    ''' <summary>
+    ''' Silent version check at start: the reply refreshes and stores version and prices, no message.
+    ''' </summary>
+    Private Sub Check_Version()
+        bUpdateCheck_manuell = False
+        bUpdateCheck_ShowMessage = False
+        WebBrowser1.Navigate("https://www.vendor-site.example/version/sytedex.php?v=" & sVC_Content)
+    End Sub
     Private Sub Button_Settings_General_Click(sender As Object, e As EventArgs) Handles Button_Settings_General.Click
         Button_Focus.Focus()
         frm_sytedex_settings.ShowDialog()

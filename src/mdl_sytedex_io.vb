@@ -45,7 +45,7 @@ Module mdl_sytedex_io
 
         Dim sFiles() As String = System.IO.Directory.GetFiles(sSrcPath)
         For i As Integer = 0 To sFiles.Length - 1
-            sFile = sFiles(i).Substring(sFiles(i).LastIndexOf("\") + 1)
+            sFile = System.IO.Path.GetFileName(sFiles(i))
             ' Copy is always called with overwrite; bOverWrite only decides whether an existing
             ' target is skipped.
             If bOverWrite Or Not (System.IO.File.Exists(sDestPath & "\" & sFile)) Then
@@ -62,7 +62,7 @@ Module mdl_sytedex_io
                 ' Skips the destination when it lies inside the source, so the copy does not
                 ' recurse into itself; the test compares path strings exactly.
                 If sfolders(i) <> sDestPath Then
-                    sFolder = sfolders(i).Substring(sfolders(i).LastIndexOf("\") + 1)
+                    sFolder = System.IO.Path.GetFileName(sfolders(i))
                     CopyFolder(sfolders(i), sDestPath & "\" & sFolder, True, bOverWrite)
                 End If
             Next
