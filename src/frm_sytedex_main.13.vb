@@ -120,7 +120,7 @@ Partial Public Class frm_sytedex_main
                 ' The digit in the tag matches the number of filled content columns, here 5. A
                 ' header tag and its data rows ("T5-H", "T5") must carry the same digit, so change
                 ' both when a column is added. Header index 7 sits in column 5 above sRC_Result(n,
-                ' 4), so headers 5 and 6 are skipped in this mode.
+                ' 6), so headers 5 and 6 are skipped in this mode.
                 sExp(iExpCount, 0) = "T5-H"
                 sExp(iExpCount, 1) = sLX_LV1_Header(iRC_Mode, 1)
                 sExp(iExpCount, 2) = sLX_LV1_Header(iRC_Mode, 2)
@@ -140,7 +140,7 @@ Partial Public Class frm_sytedex_main
                     sExp(iExpCount, 2) = sRC_Result(n, 1)
                     sExp(iExpCount, 3) = sRC_Result(n, 2)
                     sExp(iExpCount, 4) = sRC_Result(n, 3)
-                    sExp(iExpCount, 5) = sRC_Result(n, 4)
+                    sExp(iExpCount, 5) = sRC_Result(n, 6)
                     sExp(iExpCount, 6) = ""
                     sExp(iExpCount, 7) = ""
                     iExpCount += 1
@@ -342,7 +342,7 @@ Partial Public Class frm_sytedex_main
                 sExp(iExpCount, 3) = sLX_LV1_Header(iRC_Mode, 3)
                 sExp(iExpCount, 4) = sLX_LV1_Header(iRC_Mode, 4)
                 sExp(iExpCount, 5) = sLX_LV1_Header(iRC_Mode, 5)
-                ' Header index 9 stands above sRC_Result(n, 5) in column 6, where mode 2 uses
+                ' Header index 9 stands above sRC_Result(n, 8) in column 6, where mode 2 uses
                 ' header 6.
                 sExp(iExpCount, 6) = sLX_LV1_Header(iRC_Mode, 9)
                 sExp(iExpCount, 7) = ""
@@ -354,14 +354,14 @@ Partial Public Class frm_sytedex_main
                     sExp(iExpCount, 3) = sRC_Result(n, 2)
                     sExp(iExpCount, 4) = sRC_Result(n, 3)
                     sExp(iExpCount, 5) = sRC_Result(n, 4)
-                    sExp(iExpCount, 6) = sRC_Result(n, 5)
+                    sExp(iExpCount, 6) = sRC_Result(n, 8)
                     sExp(iExpCount, 7) = ""
                     iExpCount += 1
                 Next
                 Exit Select
 
             ' Mode 4 writes the widest table, "T7", filling all seven content columns. Header
-            ' index 13 labels sRC_Result(n, 6) in column 7.
+            ' index 13 labels sRC_Result(n, 12) in column 7.
             Case Is = 4 'Inverse Problem (CVM: Tau) by CRITERION 2
                 'Write project parameters
                 sExp(iExpCount, 0) = "B1"
@@ -460,7 +460,7 @@ Partial Public Class frm_sytedex_main
                     sExp(iExpCount, 4) = sRC_Result(n, 3)
                     sExp(iExpCount, 5) = sRC_Result(n, 4)
                     sExp(iExpCount, 6) = sRC_Result(n, 5)
-                    sExp(iExpCount, 7) = sRC_Result(n, 6)
+                    sExp(iExpCount, 7) = sRC_Result(n, 12)
                     iExpCount += 1
                 Next
                 Exit Select
@@ -564,7 +564,7 @@ Partial Public Class frm_sytedex_main
                     sExp(iExpCount, 3) = sRC_Result(n, 2)
                     sExp(iExpCount, 4) = sRC_Result(n, 3)
                     sExp(iExpCount, 5) = sRC_Result(n, 4)
-                    sExp(iExpCount, 6) = sRC_Result(n, 5)
+                    sExp(iExpCount, 6) = sRC_Result(n, 8)
                     sExp(iExpCount, 7) = ""
                     iExpCount += 1
                 Next
@@ -670,7 +670,7 @@ Partial Public Class frm_sytedex_main
                     sExp(iExpCount, 4) = sRC_Result(n, 3)
                     sExp(iExpCount, 5) = sRC_Result(n, 4)
                     sExp(iExpCount, 6) = sRC_Result(n, 5)
-                    sExp(iExpCount, 7) = sRC_Result(n, 6)
+                    sExp(iExpCount, 7) = sRC_Result(n, 12)
                     iExpCount += 1
                 Next
                 Exit Select

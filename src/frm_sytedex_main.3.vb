@@ -430,6 +430,9 @@ errX4:
         frm_sytedex_settings.ShowDialog()
         If sLanguage = sLangOld Then Exit Sub
         Language_Set()
+        ' Input labels and table headers of the current mode follow the new language.
+        Input_Save()
+        Input_Show()
         ' Label_SW follows the Help radio button, which Language_Set may have moved; nothing
         ' changes unless the language differs from sLangOld.
         Label_SW.Left = RadioButton_Help.Right + 20
