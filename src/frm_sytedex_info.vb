@@ -89,20 +89,20 @@ Public Class frm_sytedex_info
 
     Private Sub LinkLabel_Web_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_Web.LinkClicked
 
-        System.Diagnostics.Process.Start("https://www.lormelin.example")
+        BASIC_Open("https://www.lormelin.example")
 
     End Sub
 
     Private Sub LinkLabel_News_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_News.LinkClicked
 
-        System.Diagnostics.Process.Start("https://twitter.com/lormelin_de")
+        BASIC_Open("https://twitter.com/lormelin_de")
 
     End Sub
 
     Private Sub LinkLabel_Email_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_Email.LinkClicked
 
         ' The mailto scheme hands the address to the default mail client.
-        System.Diagnostics.Process.Start("mailto:lormelin@lormelin.example")
+        BASIC_Open("mailto:lormelin@lormelin.example")
 
     End Sub
 

@@ -248,11 +248,11 @@ Partial Public Class frm_sytedex_main
     End Sub
     Private Sub Button_Help_HP_lormelin_Click(sender As Object, e As EventArgs) Handles Button_Help_HP_lormelin.Click
         Me.Button_Focus.Focus()
-        System.Diagnostics.Process.Start("https://www.vendor-site.example")
+        BASIC_Open("https://www.vendor-site.example")
     End Sub
     Private Sub Button_Help_Mail_lormelin_Click(sender As Object, e As EventArgs) Handles Button_Help_Mail_lormelin.Click
         Me.Button_Focus.Focus()
-        System.Diagnostics.Process.Start("mailto:info@vendor-site.example")
+        BASIC_Open("mailto:info@vendor-site.example")
     End Sub
     Private Sub Button_Help_Intro_Click(sender As Object, e As EventArgs) Handles Button_Help_Intro.Click
         Me.Button_Focus.Focus()

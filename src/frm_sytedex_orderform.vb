@@ -146,7 +146,7 @@ Public Class frm_sytedex_orderform
     Private Sub Button_PriceList_Click(sender As Object, e As System.EventArgs) Handles Button_PriceList.Click
         ' Focus is moved to Button_Focus, which has TabStop off.
         Button_Focus.Focus()
-        System.Diagnostics.Process.Start("https://www.beispielsoft.example/preisliste/")
+        BASIC_Open("https://www.beispielsoft.example/preisliste/")
     End Sub
 
     Private Sub Button_OrderForm_Click(sender As Object, e As System.EventArgs) Handles Button_Orderform.Click
@@ -388,7 +388,7 @@ EndOfCodeCheck:
 
         ' The shell hands the mailto URI to the default mail client, which opens a prepared
         ' message. Nothing is sent until the user sends it there.
-        System.Diagnostics.Process.Start("mailto: " & sRecipient & sParam)
+        BASIC_Open("mailto: " & sRecipient & sParam)
 
     End Sub
 

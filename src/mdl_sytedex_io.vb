@@ -69,6 +69,18 @@ Module mdl_sytedex_io
         End If
     End Sub
 
+    ''' <summary>
+    ''' Hands a page, a mailto: address or a document to the desktop's opener. Windows opens it
+    ''' through the shell; elsewhere xdg-open is started with it as its argument.
+    ''' </summary>
+    Public Sub BASIC_Open(ByVal sTarget As String)
+        If Environment.OSVersion.Platform = PlatformID.Win32NT Then
+            System.Diagnostics.Process.Start(sTarget)
+        Else
+            System.Diagnostics.Process.Start("xdg-open", """" & sTarget & """")
+        End If
+    End Sub
+
 #End Region
 
 #Region " Datenbank-Files "
