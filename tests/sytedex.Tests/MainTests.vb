@@ -161,6 +161,30 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub LongRuns_CancelStops_AndOver99999ResultsAreCutWithMessage54()
+        Dim oMain As frm_sytedex_main = StartProgram()
+        Run(Sub()
+                Dim oCancel As New System.Windows.Forms.Timer With {.Interval = 500}
+                AddHandler oCancel.Tick, Sub()
+                                             oCancel.Stop()
+                                             oMain.Button_XCalc.PerformClick()
+                                         End Sub
+                oCancel.Start()
+                Dim oClock As Stopwatch = Stopwatch.StartNew()
+                Calculate(oMain, oMain.Button_MainCalc_2, "20000", "100", "1000", "0.1", "0", "0", "0", "0")
+                Assert.InRange(oClock.ElapsedMilliseconds, 0, 20000)
+                Assert.Equal(0, oMain.DGV_Results.RowCount)
+                Assert.False(oMain.Button_XCalc.Visible)
+                Assert.Empty(Messages)
+                Calculate(oMain, oMain.Button_MainCalc_1, "100000", "100", "200", "0.1", "0", "10000", "0", "10000")
+                Assert.Equal({"SYTEDEX – Ergebnisse|Es gibt mehr als 99.999 Ergebnisse." & vbCrLf & "Die Liste wurde bei 99.999 Ergebnissen abgeschnitten." & vbCrLf & "Bitte schränken Sie die Eingabewerte ein."}, Messages)
+                Assert.Equal("Ergebnisse: >99999", oMain.Label_SB_ResultCount.Text)
+                Assert.Equal(8, oMain.DGV_Results.RowCount)
+                oMain.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Copy_PutsTheTabSeparatedProjectOnTheClipboard()
         Dim oMain As frm_sytedex_main = StartProgram()
         Run(Sub()
