@@ -30,12 +30,15 @@ Public Class frm_sytedex_info
         '
         ' Kundendaten aus Datenbank auslesen und den entsprechenden Variablen zuweisen
         sFName = sAppDataFolder & "\PreCut\pcoreg.ini"
-        DB_Load(sFName, vbTab)
-        ' Fields are taken by fixed row positions 0 to 3, so the file must keep that order.
-        sKdName = sDB_Field(0, 1)
-        sKdNr = sDB_Field(1, 1)
-        sLicenseKey = sDB_Field(2, 1)
-        sLicenseDate = sDB_Field(3, 1)
+        ' Without a registration record (new installation) the values stay as they are.
+        If FileExists(sFName) Then
+            DB_Load(sFName, vbTab)
+            ' Fields are taken by fixed row positions 0 to 3, so the file must keep that order.
+            sKdName = sDB_Field(0, 1)
+            sKdNr = sDB_Field(1, 1)
+            sLicenseKey = sDB_Field(2, 1)
+            sLicenseDate = sDB_Field(3, 1)
+        End If
         ' Must be built before Language_Set runs, which puts it into the expiry label.
         sLicenseDate2 = ""
         ' Only a value of exactly 10 characters is decoded; an empty or differently sized value

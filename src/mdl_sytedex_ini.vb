@@ -100,7 +100,54 @@ Module mdl_sytedex_ini
         sTXT_Key = "ABCDEFGHJKLMNPQRSTUVWXYZabcdefghjklmnpqrstuvwxyz23456789" & Chr(8)
     End Sub
 
+    ''' <summary>
+    ''' Called by the register dialog after the key check matched: registers the running program
+    ''' and records the registration in PreCut\pcoreg.ini, where the About dialog reads it (rows:
+    ''' name, customer number, key, licence date, licence number; label, tab, value). Licence 71
+    ''' (time licence) needs its licence date in sLicenseDate2, not passed yet; otherwise
+    ''' bLic_STE_CheckError is set and nothing is registered.
+    ''' </summary>
     Public Sub SW_Register()
+        Dim sFName As String = sAppDataFolder & "\PreCut\pcoreg.ini"
+        sLicenseDate = ""
+        If Val(sLicNr) = 71 Then
+            ' Same check as the main form's Load: 0 or more days left means valid.
+            Try
+                lDateDiff = DateDiff("d", Now.ToLongDateString, sLicenseDate2)
+            Catch ex As Exception
+                bLic_STE_CheckError = True
+                Exit Sub
+            End Try
+            bLic_STE_Expired = (lDateDiff < 0)
+            If bLic_STE_Expired Then
+                bLic_STE_CheckError = True
+                Exit Sub
+            End If
+            ' Stored form read by the About dialog: each character of "dd.mm.yyyy" 17 code points up.
+            For i As Integer = 1 To Len(sLicenseDate2)
+                sLicenseDate &= Chr(Asc(Mid(sLicenseDate2, i, 1)) + 17)
+            Next
+        End If
+
+        bShareware = False
+
+        Try
+            System.IO.Directory.CreateDirectory(sAppDataFolder & "\PreCut")
+            System.IO.File.Delete(sFName)
+        Catch ex As Exception
+            bLicWriteError = True
+            Exit Sub
+        End Try
+        Erase sDB_Field
+        ReDim sDB_Field(4, 1)
+        sDB_Field(0, 0) = "Name" : sDB_Field(0, 1) = sKdName
+        sDB_Field(1, 0) = "KdNr" : sDB_Field(1, 1) = sKdNr
+        sDB_Field(2, 0) = "Key" : sDB_Field(2, 1) = sLicenseKey
+        sDB_Field(3, 0) = "LicDate" : sDB_Field(3, 1) = sLicenseDate
+        sDB_Field(4, 0) = "LicNr" : sDB_Field(4, 1) = Trim(sLicNr)
+        DB_Save(sFName, vbTab, 4, 1)
+        ' DB_Save keeps its errors to itself, so a missing file tells that writing failed.
+        If Not FileExists(sFName) Then bLicWriteError = True
     End Sub
 #End Region
 
@@ -188,21 +235,64 @@ Module mdl_sytedex_ini
 #End Region
 
 #Region " Bestellung "
+    ''' <summary>
+    ''' Reads the customer data of the order assistant from order.ini (key, tab, value).
+    ''' </summary>
     Public Sub Order_Load()
+        DB_Load(sAppDataFolder & "\order.ini", vbTab)
+        For n As Integer = 0 To iDB_Field_ZeilenCount
+            Select Case Trim(Replace(sDB_Field(n, 0), vbLf, ""))
+                Case "Company" : sOA_Company = sDB_Field(n, 1)
+                Case "Anrede" : sOA_Anrede = sDB_Field(n, 1)
+                Case "Vorname" : sOA_Vorname = sDB_Field(n, 1)
+                Case "Name" : sOA_Name = sDB_Field(n, 1)
+                Case "Street" : sOA_Street = sDB_Field(n, 1)
+                Case "ZIP" : sOA_ZIP = sDB_Field(n, 1)
+                Case "City" : sOA_City = sDB_Field(n, 1)
+                Case "Country" : sOA_Country = sDB_Field(n, 1)
+                Case "Email" : sOA_Email = sDB_Field(n, 1)
+                Case "Register" : sOA_Register = sDB_Field(n, 1)
+                Case "KdNr" : sOA_KdNr = sDB_Field(n, 1)
+                Case "Payment" : iOA_Payment = Val(sDB_Field(n, 1))
+                Case "InfoMail" : bOA_InfoMail = (sDB_Field(n, 1) = "1")
+            End Select
+        Next
     End Sub
 
     Public Sub Order_Save()
+        Dim sKeys() As String = {"Company", "Anrede", "Vorname", "Name", "Street", "ZIP", "City", "Country", "Email", "Register", "KdNr", "Payment", "InfoMail"}
+        Dim sValues() As String = {sOA_Company, sOA_Anrede, sOA_Vorname, sOA_Name, sOA_Street, sOA_ZIP, sOA_City, sOA_Country, sOA_Email, _
+                                   sOA_Register, sOA_KdNr, iOA_Payment.ToString, IIf(bOA_InfoMail, "1", "0")}
+        Erase sDB_Field
+        ReDim sDB_Field(sKeys.Length - 1, 1)
+        For n As Integer = 0 To sKeys.Length - 1
+            sDB_Field(n, 0) = sKeys(n)
+            sDB_Field(n, 1) = sValues(n)
+        Next
+        DB_Save(sAppDataFolder & "\order.ini", vbTab, sKeys.Length - 1, 1)
     End Sub
 
+    ''' <summary>
+    ''' Opens the printable order form (doc\orderform_[sLanguage].txt beside the program).
+    ''' </summary>
     Public Sub BASIC_ShowOrderForm()
+        BASIC_Open(System.IO.Path.Combine(sAppPath, "doc", "orderform_" & sLanguage & ".txt"))
     End Sub
 #End Region
 
 #Region " Hilfe "
+    ''' <summary>
+    ''' Opens the handbook (doc\handbook_[sLanguage].txt) in the desktop's document viewer.
+    ''' </summary>
     Public Sub BASIC_ShowHelpFile()
+        BASIC_Open(System.IO.Path.Combine(sAppPath, "doc", "handbook_" & sLanguage & ".txt"))
     End Sub
 
+    ''' <summary>
+    ''' Opens the licence agreement (doc\license_[sLanguage].txt) in the desktop's document viewer.
+    ''' </summary>
     Public Sub BASIC_ShowLicenseText()
+        BASIC_Open(System.IO.Path.Combine(sAppPath, "doc", "license_" & sLanguage & ".txt"))
     End Sub
 #End Region
 
