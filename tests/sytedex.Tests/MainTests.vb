@@ -4,19 +4,6 @@
 ''' </summary>
 Public Class MainTests
 
-    ''' <summary>
-    ''' Switches to a mode, types the inputs into the visible boxes and presses Calculate.
-    ''' </summary>
-    Private Shared Sub Calculate(ByVal oMain As frm_sytedex_main, ByVal oMode As Button, ParamArray sInputs() As String)
-        oMode.PerformClick()
-        Dim oBoxes() As TextBox = {oMain.TextBox_Input1, oMain.TextBox_Input2, oMain.TextBox_Input3, oMain.TextBox_Input4, _
-                                   oMain.TextBox_Input5, oMain.TextBox_Input6, oMain.TextBox_Input7, oMain.TextBox_Input8}
-        For i As Integer = 0 To sInputs.Length - 1
-            oBoxes(i).Text = sInputs(i)
-        Next
-        oMain.Button_Calc.PerformClick()
-    End Sub
-
     Private Shared Function Row(ByVal oGrid As DataGridView, ByVal iRow As Integer, ParamArray iCols() As Integer) As String
         Return String.Join(" | ", iCols.Select(Function(c) CStr(oGrid(c, iRow).Value)))
     End Function

@@ -4,16 +4,6 @@
 ''' </summary>
 Public Class PrintTests
 
-    Private Shared Sub Calculate(ByVal oMain As frm_sytedex_main, ByVal oMode As Button, ParamArray sInputs() As String)
-        oMode.PerformClick()
-        Dim oBoxes() As TextBox = {oMain.TextBox_Input1, oMain.TextBox_Input2, oMain.TextBox_Input3, oMain.TextBox_Input4, _
-                                   oMain.TextBox_Input5, oMain.TextBox_Input6, oMain.TextBox_Input7, oMain.TextBox_Input8}
-        For i As Integer = 0 To sInputs.Length - 1
-            oBoxes(i).Text = sInputs(i)
-        Next
-        oMain.Button_Calc.PerformClick()
-    End Sub
-
     ''' <summary>
     ''' Presses Print in the main window; oAct gets the open dialog, which is closed afterwards.
     ''' </summary>
