@@ -79,13 +79,15 @@ Module mdl_sytedex_ini
     ''' Reads ini\asm.ini of the program folder: key, tab, value.
     ''' </summary>
     Public Sub ASM_Load()
+        Dim sKeyName As String
         DB_Load(sAppPath & "\ini\asm.ini", vbTab)
         For n As Integer = 0 To iDB_Field_ZeilenCount
-            Select Case Trim(Replace(sDB_Field(n, 0), vbLf, ""))
+            sKeyName = Trim(Replace(sDB_Field(n, 0), vbLf, ""))
+            Select Case sKeyName
                 Case "" : Continue For
                 Case "other" : iASM_Other(0) = Val(sDB_Field(n, 1))
                 Case "other_ASM" : iASM_Other(1) = Val(sDB_Field(n, 1))
-                Case Else : iASM_Main(Trim(Replace(sDB_Field(n, 0), vbLf, ""))) = Val(sDB_Field(n, 1))
+                Case Else : iASM_Main(sKeyName) = Val(sDB_Field(n, 1))
             End Select
         Next
     End Sub
