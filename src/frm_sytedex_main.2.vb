@@ -123,7 +123,13 @@ Partial Public Class frm_sytedex_main
         ' By now bStart is False, so changing the width forces one full Resize layout pass before
         ' the window is first shown.
         Me.Width = Me.Width + 1 : Me.Width = Me.Width - 1 ' just to force FormResize
+        ' Outside Windows, Mono never returns from this Show, made inside the form's own first Show,
+        ' while the form is maximized: it waits for a show message that never comes. There the form
+        ' is shown in the normal state and set maximized again; its Size is already the working area.
+        Dim bMonoMaximized As Boolean = Environment.OSVersion.Platform <> PlatformID.Win32NT And Me.WindowState = FormWindowState.Maximized
+        If bMonoMaximized Then Me.WindowState = FormWindowState.Normal
         Me.Show()
+        If bMonoMaximized Then Me.WindowState = FormWindowState.Maximized
 
 
         ' An automatic check is marked as not manual and asks for a message. The result comes back
@@ -424,9 +430,11 @@ Partial Public Class frm_sytedex_main
             If Me.WindowState = FormWindowState.Normal Then
                 Me.WindowState = FormWindowState.Maximized
                 Label_W_Max.Image = My.Resources.wwin_16
+                bMainWindow_maximized = True
             Else
                 Me.WindowState = FormWindowState.Normal
                 Label_W_Max.Image = My.Resources.wmax_16
+                bMainWindow_maximized = False
                 ' Restores the last stored normal size, since maximizing does not change it.
                 Me.Size = New Size(iMainWindow_width, iMainWindow_height)
             End If

@@ -9,7 +9,7 @@ Public Class MainTests
     End Function
 
     <Fact>
-    Public Sub Start_ShowsSplashGermanTextsTrialDays_AndKeepsInputsAndRunCount()
+    Public Sub Start_ShowsSplashGermanTextsTrialDays_AndKeepsInputsRunCountAndMaximisedWindow()
         Dim oMain As frm_sytedex_main = StartProgram()
         Dim sFolder As String = sAppDataFolder
         Run(Sub()
@@ -23,12 +23,18 @@ Public Class MainTests
                 Assert.Equal(1, lRuns)
                 Assert.Contains("Runs" & vbTab & "1" & vbTab, File.ReadAllText(sFolder & "/RasterCalc/sytedex.ini"))
                 oMain.TextBox_Input1.Text = "2750"
+                ' The title bar's maximise button, clicked as the user does. The close label ends the
+                ' process (End), so the window is closed here, which saves the same way.
+                GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance). _
+                    Invoke(oMain.Label_W_Max, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
                 oMain.Close()
+                Assert.Contains("Maximized" & vbTab & "1" & vbTab, File.ReadAllText(sFolder & "/RasterCalc/sytedex.ini"))
             End Sub)
         oMain = StartProgram(Nothing, True)
         Run(Sub()
                 Assert.Equal(2, lRuns)
                 Assert.Equal("2750", oMain.TextBox_Input1.Text)
+                Assert.Equal(Screen.PrimaryScreen.WorkingArea.Width, oMain.Width)
                 oMain.Close()
             End Sub)
     End Sub
