@@ -77,6 +77,7 @@ Public Class frm_sytedex_orderform
 
         Else
 
+            Label_R_CusNo.Text = "-"
             TextBox_Company.Text = ""
             TextBox_Title.Text = ""
             TextBox_FirstName.Text = ""

@@ -112,6 +112,8 @@ Public Class RegisterOrderTests
                 oMain.RadioButton_Help.Checked = True
                 Drive(Of frm_sytedex_orderform)(
                     Sub(f)
+                        ' A new installation has no customer number.
+                        Assert.Equal("-", f.Label_R_CusNo.Text)
                         Messages.Clear()
                         f.TextBox_L.Text = "0"
                         ' Each box in turn is the first one missing; it is filled after its message.
