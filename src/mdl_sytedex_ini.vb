@@ -148,7 +148,7 @@ Module mdl_sytedex_ini
         sDB_Field(3, 0) = "LicDate" : sDB_Field(3, 1) = sLicenseDate
         sDB_Field(4, 0) = "LicNr" : sDB_Field(4, 1) = Trim(sLicNr)
         DB_Save(sFName, vbTab, 4, 1)
-        ' DB_Save keeps its errors to itself, so a missing file tells that writing failed.
+        ' DB_Save reports its errors only to the user, so a missing file tells that writing failed.
         If Not FileExists(sFName) Then bLicWriteError = True
     End Sub
 #End Region

@@ -104,9 +104,9 @@ Module mdl_sytedex_io
             Exit Sub
         Else    'Datei einlesen
             Erase sDB_IO_Field
-            ' Splits on CR only, so in CRLF files every element after the first starts with the LF
+            ' CRLF is read as CR first, then the text is split on CR, so no row starts with the LF
             ' character.
-            sDB_IO_Field = My.Computer.FileSystem.ReadAllText(sFName, System.Text.Encoding.Default).Split(vbCr)
+            sDB_IO_Field = My.Computer.FileSystem.ReadAllText(sFName, System.Text.Encoding.Default).Replace(vbCrLf, vbCr).Split(vbCr)
             ' This is the highest index, not the line count: "a<CR>b<CR>" splits into three
             ' elements, so the value is 2.
             iDB_Field_ZeilenCount = UBound(sDB_IO_Field, 1)
@@ -185,6 +185,8 @@ Module mdl_sytedex_io
             Next i
 
         Catch ex As Exception
+            ' A file that cannot be opened or written is reported, as DB_Load does.
+            MsgBox(sLX_MSG(110, 2) & sFName & sLX_MSG(110, 3), MsgBoxStyle.Critical, sLX_MSG(110, 1))
         Finally
             If Not IsNothing(write) Then write.Close()
         End Try
@@ -213,6 +215,8 @@ Module mdl_sytedex_io
             Next i
 
         Catch ex As Exception
+            ' A file that cannot be opened or written is reported, as DB_Load does.
+            MsgBox(sLX_MSG(110, 2) & sFName & sLX_MSG(110, 3), MsgBoxStyle.Critical, sLX_MSG(110, 1))
         Finally
             If Not IsNothing(write) Then write.Close()
         End Try
