@@ -383,8 +383,9 @@ EndOfCodeCheck:
         End If
         If sBody.Length > 0 Then
             ' The body's line breaks are percent-encoded because a mailto URI cannot carry raw CR
-            ' or LF characters. The remaining text is appended as typed.
-            AddMailParam(sParam, "body=" & sBody.Replace(vbLf, "%0d").Replace(vbCr, "%0a"))
+            ' or LF characters, and so are "%", "&" and "#", which would end or cut the body. The
+            ' remaining text is appended as typed.
+            AddMailParam(sParam, "body=" & sBody.Replace("%", "%25").Replace("&", "%26").Replace("#", "%23").Replace(vbCr, "%0d").Replace(vbLf, "%0a"))
         End If
 
         ' The shell hands the mailto URI to the default mail client, which opens a prepared

@@ -159,6 +159,7 @@ Public Class RegisterOrderTests
                         f.TextBox_Country.Text = "Deutschland"
                         f.TextBox_EMail.Text = "max@example.org"
                         f.TextBox_Register.Text = "Muster GmbH"
+                        f.TextBox_Remarks.Text = "Halle 3 & 4, Tor #2, 100%"
                         f.Button_EMail.PerformClick()
                         sTotal = f.Label_R_Price_Total.Text
                         f.Button_Orderform.PerformClick()
@@ -189,9 +190,10 @@ Public Class RegisterOrderTests
         Assert.Equal("Muster GmbH|Herr|Max|Muster|Hauptstraße 1|12345|Musterstadt|Deutschland|max@example.org|Muster GmbH", sReadBack)
         Assert.Equal("Muster GmbH", sRegister)
         Dim sMail As String = OpenLog("mailto: bestellung@beispielsoft.example?subject=Bestellung SYTEDEX&body=")
-        Assert.Contains("Anzahl: 2 Lizenz(en) SYTEDEX 4 zu je EUR 59,90%0dund 1 Update-Lizenz(en) zu je EUR 19,90", sMail)
-        Assert.Contains("Gesamtpreis:%0dEUR 139.70", sMail)
-        Assert.Contains("Muster GmbH%0dHerr Max Muster%0dHauptstraße 1%0d12345 Musterstadt%0dDeutschland", sMail)
+        Assert.Contains("Anzahl: 2 Lizenz(en) SYTEDEX 4 zu je EUR 59,90%0aund 1 Update-Lizenz(en) zu je EUR 19,90", sMail)
+        Assert.Contains("Gesamtpreis:%0aEUR 139.70", sMail)
+        Assert.Contains("Muster GmbH%0aHerr Max Muster%0aHauptstraße 1%0a12345 Musterstadt%0aDeutschland%0a%0d%0a", sMail)
+        Assert.Contains("Halle 3 %26 4, Tor %232, 100%25%0d%0a", sMail)
         Assert.True(File.Exists(OpenLog("orderform_de.txt")))
     End Sub
 
