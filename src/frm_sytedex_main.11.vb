@@ -53,11 +53,13 @@ Partial Public Class frm_sytedex_main
         ' For modes 1, 2, 7 and 8 this also keeps the scale factor clear of a division by
         ' zero.
         If dRC_Lges = 0 Then
+            g.Dispose() : objBMP.Dispose()
             Exit Sub
         End If
         ' Mode 2 draws bars of width x_dOL, so with zero there is nothing to place and the
         ' sketch is skipped.
         If iRC_Mode = 2 And x_dOL = 0 Then
+            g.Dispose() : objBMP.Dispose()
             Exit Sub
         End If
 
@@ -368,8 +370,9 @@ Partial Public Class frm_sytedex_main
                     If i > 1 Then
                         _y_offset = _y_offset + dDOL + dDZR
                     End If
-                    ' Bars are 12 px tall, centred on the main line.
-                    Dim r1 As New Rectangle(_y_offset, helper_y_offset - 6, dDOL, 12)
+                    ' Bars are 12 px tall, centred on the main line, and at least 1 px wide, as the
+                    ' brush takes no empty rectangle.
+                    Dim r1 As New Rectangle(_y_offset, helper_y_offset - 6, Math.Max(dDOL, 1), 12)
                     ' A brush is created for every bar, so each one is disposed in Finally,
                     ' even if FillRectangle throws.
                     Dim fade As New Drawing2D.LinearGradientBrush(r1, Color.FromArgb(75, 83, 109), Color.FromArgb(53, 58, 69), Drawing2D.LinearGradientMode.Vertical)
@@ -1419,7 +1422,9 @@ Partial Public Class frm_sytedex_main
         End Select
 
         ' The bitmap is handed to the picture box only after all drawing is done, so an early
-        ' exit leaves the previous picture visible.
+        ' exit leaves the previous picture visible. The picture it replaces is released.
+        g.Dispose()
+        If PictureBox_Result_GFX.Image IsNot Nothing Then PictureBox_Result_GFX.Image.Dispose()
         PictureBox_Result_GFX.Image = objBMP
     End Sub
 

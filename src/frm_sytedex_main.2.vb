@@ -341,6 +341,7 @@ Partial Public Class frm_sytedex_main
                         Me.Left = MyPoint.X
                         Me.Width = FormRight - MyPoint.X
                     ElseIf Me.Width = iForm_Width_Min And MyPoint.X < Me.Left Then
+                        Me.Left = MyPoint.X
                         Me.Width = FormRight - MyPoint.X
                     End If
                 Case 2
@@ -351,6 +352,7 @@ Partial Public Class frm_sytedex_main
                         Me.Top = MyPoint.Y
                         Me.Height = FormBottom - MyPoint.Y
                     ElseIf Me.Height = iForm_Height_Min And MyPoint.Y < Me.Top Then
+                        Me.Top = MyPoint.Y
                         Me.Height = FormBottom - MyPoint.Y
                     End If
                 Case 4
@@ -360,12 +362,14 @@ Partial Public Class frm_sytedex_main
                         Me.Left = MyPoint.X
                         Me.Width = FormRight - MyPoint.X
                     ElseIf Me.Width = iForm_Width_Min And MyPoint.X < Me.Left Then
+                        Me.Left = MyPoint.X
                         Me.Width = FormRight - MyPoint.X
                     End If
                     If Me.Height > iForm_Height_Min Then
                         Me.Top = MyPoint.Y
                         Me.Height = FormBottom - MyPoint.Y
                     ElseIf Me.Height = iForm_Height_Min And MyPoint.Y < Me.Top Then
+                        Me.Top = MyPoint.Y
                         Me.Height = FormBottom - MyPoint.Y
                     End If
                 Case 6
@@ -373,6 +377,7 @@ Partial Public Class frm_sytedex_main
                         Me.Left = MyPoint.X
                         Me.Width = FormRight - MyPoint.X
                     ElseIf Me.Width = iForm_Width_Min And MyPoint.X < Me.Left Then
+                        Me.Left = MyPoint.X
                         Me.Width = FormRight - MyPoint.X
                     End If
                     Me.Height = MyPoint.Y - Me.Location.Y
@@ -382,6 +387,7 @@ Partial Public Class frm_sytedex_main
                         Me.Top = MyPoint.Y
                         Me.Height = FormBottom - MyPoint.Y
                     ElseIf Me.Height = iForm_Height_Min And MyPoint.Y < Me.Top Then
+                        Me.Top = MyPoint.Y
                         Me.Height = FormBottom - MyPoint.Y
                     End If
                 Case 8

@@ -12,8 +12,9 @@ Partial Public Class frm_sytedex_main
         With TextBox_Input1
             Dim dTemp As Decimal
             ' Empty text, or text whose leading number is zero such as "0." or "0.00", becomes
-            ' "0". Val returns 0 for an empty string, so testing both with Or is harmless.
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            ' "0". Val returns 0 for an empty string, so testing both with Or is harmless. A
+            ' comma is read as a point here too, so "0,5" is not taken for zero.
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 ' A leading point gets a zero in front, e.g. ".5" becomes "0.5".
@@ -84,7 +85,7 @@ Partial Public Class frm_sytedex_main
         'Sicherheitsabfragen
         With TextBox_Input2
             Dim dTemp As Decimal
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -136,7 +137,7 @@ Partial Public Class frm_sytedex_main
         'Sicherheitsabfragen
         With TextBox_Input3
             Dim dTemp As Decimal
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -187,7 +188,7 @@ Partial Public Class frm_sytedex_main
         'Sicherheitsabfragen
         With TextBox_Input4
             Dim dTemp As Decimal
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -238,7 +239,7 @@ Partial Public Class frm_sytedex_main
         'Sicherheitsabfragen
         With TextBox_Input5
             Dim dTemp As Decimal
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -289,7 +290,7 @@ Partial Public Class frm_sytedex_main
         'Sicherheitsabfragen
         With TextBox_Input6
             Dim dTemp As Decimal
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -340,7 +341,7 @@ Partial Public Class frm_sytedex_main
 
         With TextBox_Input7
             Dim dTemp As Decimal
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -391,7 +392,7 @@ Partial Public Class frm_sytedex_main
         'Sicherheitsabfragen
         With TextBox_Input8
             Dim dTemp As Decimal
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 .Text = "0"
             ElseIf Mid(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text

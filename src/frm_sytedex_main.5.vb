@@ -7,6 +7,8 @@ Partial Public Class frm_sytedex_main
         Dim oBmp As Bitmap = New Bitmap(PictureBox_Result_GFX.Width, PictureBox_Result_GFX.Height, Imaging.PixelFormat.Format32bppArgb)
         Dim oGraph As Graphics = Graphics.FromImage(oBmp)
         oGraph.Clear(Color.FromArgb(254, 249, 241))
+        oGraph.Dispose()
+        If PictureBox_Result_GFX.Image IsNot Nothing Then PictureBox_Result_GFX.Image.Dispose()
         PictureBox_Result_GFX.Image = oBmp
 
         Prepare_DGV()
@@ -295,7 +297,8 @@ Partial Public Class frm_sytedex_main
 
         End Select
 
-        bCalcSuccesfull = True
+        ' An input error (RC_InputError) or a cancel leaves the run unsuccessful.
+        If bCalcExit And iRC_Mode <= 6 Then bCalcSuccesfull = False
     End Sub
 
     Private Sub Button_Cancel_Click(sender As Object, e As System.EventArgs) Handles Button_XCalc.Click

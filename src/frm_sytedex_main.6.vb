@@ -30,9 +30,9 @@ Partial Public Class frm_sytedex_main
         Else
 
             If dRC_OLmax = 0 Then
-                If dRC_OLmin = 0 Then TextBox_Input1.Text = "1"
-                TextBox_Input2.Text = "1"
-                iRC_ErrNr = 2
+                If dRC_OLmin = 0 Then TextBox_Input2.Text = "1"
+                TextBox_Input3.Text = "1"
+                iRC_ErrNr = 3
 
             Else
 
@@ -138,10 +138,12 @@ Partial Public Class frm_sytedex_main
                                                     dRC_LZRmin = (dRC_Lmin - dRC_LSumme) / (i - 1)
 
 
-                                                    ' Both gap bounds must reach one TSW step. This also
+                                                    ' The gap must reach one TSW step, so a smaller
+                                                    ' minimum starts at one step. The maximum check
                                                     ' drops the negative gaps of too many or too long
                                                     ' elements.
-                                                    If dRC_LZRmin < dRC_TSW Or dRC_LZRmax < dRC_TSW Then ' k = LZWischenräume
+                                                    If dRC_LZRmin < dRC_TSW Then dRC_LZRmin = dRC_TSW
+                                                    If dRC_LZRmax < dRC_TSW Then ' k = LZWischenräume
                                                         '++ Variante 1 : Fehler!  kein passendes leftover gefunden ++
                                                     Else
 

@@ -34,7 +34,7 @@ Partial Public Class frm_sytedex_main
         End If
         If dRC_Tmax = 0 Then
             If dRC_Tmin = 0 Then
-                TextBox_Input2.Text = "1"
+                TextBox_Input3.Text = "1"
             End If
             TextBox_Input4.Text = "1"
             iRC_ErrNr = 4

@@ -110,9 +110,10 @@ Partial Public Class frm_sytedex_main
                 dRC_LZRmin = (dRC_Lmin - dRC_LSumme) / (dRC_L_OR09_anz1 - 1)
 
 
-                ' The spacer between openings must be at least one step.
+                ' The spacer between openings must be at least one step, so a smaller minimum
+                ' starts at one step.
                 If dRC_LZRmax < dRC_TSW Then Continue For
-                If dRC_LZRmin < dRC_TSW Then Continue For
+                If dRC_LZRmin < dRC_TSW Then dRC_LZRmin = dRC_TSW
 
                 ' Same upward rounding to a TSW multiple as jStart.
                 If dRC_LZRmin / dRC_TSW = Int(dRC_LZRmin / dRC_TSW) Then dRC_kStart = dRC_LZRmin Else dRC_kStart = Int(dRC_LZRmin / dRC_TSW) * dRC_TSW + dRC_TSW

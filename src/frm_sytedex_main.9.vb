@@ -6,6 +6,7 @@ Partial Public Class frm_sytedex_main
     ''' number outside 1 to 8 focuses nothing, but the message is still shown.
     ''' </summary>
     Private Sub RC_InputError()
+        bCalcSuccesfull = False
         ' Clearing first means no earlier results remain beside the error, and copy and print are
         ' disabled.
         Prepare_DGV()
@@ -32,6 +33,8 @@ Partial Public Class frm_sytedex_main
         Dim oBmp As Graphics
         oBmp = Graphics.FromImage(myBitmap)
         oBmp.Clear(Color.WhiteSmoke)
+        oBmp.Dispose()
+        If PictureBox_Result_GFX.Image IsNot Nothing Then PictureBox_Result_GFX.Image.Dispose()
         PictureBox_Result_GFX.Image = myBitmap
         MsgBox(sLX_MSG(52, 2), MsgBoxStyle.Information, sLX_MSG(52, 1))
     End Sub

@@ -119,9 +119,13 @@ Public Class frm_sytedex_settings
             ' Even rows get the darker shade, odd rows WhiteSmoke.
             cBG = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
             '
-            e.Graphics.FillRectangle(New SolidBrush(cBG), e.Bounds)
+            Using oBrush As New SolidBrush(cBG)
+                e.Graphics.FillRectangle(oBrush, e.Bounds)
+            End Using
         End If
-        e.Graphics.DrawString(s, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using oBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(s, e.Font, oBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_Language_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Combo_Language.Click

@@ -29,6 +29,9 @@ Public Class MainTests
                     Invoke(oMain.Label_W_Max, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
                 oMain.Close()
                 Assert.Contains("Maximized" & vbTab & "1" & vbTab, File.ReadAllText(sFolder & "/RasterCalc/sytedex.ini"))
+                ' The CRLF rows read back without a line feed in their first field.
+                DB_Load(sFolder & "/RasterCalc/sytedex.ini", vbTab)
+                Assert.Equal("AutoUpdateCheck", sDB_Field(1, 0))
             End Sub)
         oMain = StartProgram(Nothing, True)
         Run(Sub()
@@ -64,6 +67,13 @@ Public Class MainTests
                 Assert.Equal(4, oMain.DGV_Results.RowCount)
                 Assert.Equal("2 x 100 | 1 x 800 | 0 | 0 | 900", Row(oMain.DGV_Results, 0, 0, 1, 2, 3, 4))
                 Assert.Equal("7 x 100 | 6 x 50 | 150", Row(oMain.DGV_Results, 3, 0, 1, 4))
+                ' Nine elements leave gaps of 0 to 12.5 within the margins: one step, 9 x 100 and 8 x 10,
+                ' is the 31st result.
+                Calculate(oMain, oMain.Button_MainCalc_2, "1000", "100", "100", "10", "0", "50", "0", "50")
+                Assert.Equal("Ergebnisse: 31", oMain.Label_SB_ResultCount.Text)
+                ' Bars that scale to less than one pixel are still drawn.
+                Calculate(oMain, oMain.Button_MainCalc_2, "100000", "10", "10", "10", "49000", "49000", "49000", "49000")
+                Assert.Equal(1, oMain.DGV_Results.RowCount)
                 oMain.Close()
             End Sub)
     End Sub
@@ -86,6 +96,10 @@ Public Class MainTests
                 Calculate(oMain, oMain.Button_MainCalc_4, "500", "300", "100", "100", "50", "0", "0")
                 Assert.Equal(1, oMain.DGV_Results.RowCount)
                 Assert.Equal("3 x 100 | 2 x 100 | 2 x 100 | 1 x 100 | 0 | 200 | 10", Row(oMain.DGV_Results, 0, 0, 1, 2, 3, 4, 5, 12))
+                ' With four openings the smallest spacer allowed by the margins is below one step,
+                ' so the spacers start at one step: 10, 20 and 30.
+                Calculate(oMain, oMain.Button_MainCalc_4, "500", "500", "100", "100", "10", "0", "45")
+                Assert.Equal("Ergebnisse: 18", oMain.Label_SB_ResultCount.Text)
                 oMain.Close()
             End Sub)
     End Sub
@@ -146,6 +160,11 @@ Public Class MainTests
                 Assert.Equal("1", oMain.TextBox_Input1.Text)
                 Assert.Equal(1, oMain.TextBox_Input1.SelectionLength)
                 Assert.Equal(0, oMain.DGV_Results.RowCount)
+                ' A value below one written with a comma keeps its value when focus leaves the box.
+                oMain.TextBox_Input4.Focus()
+                oMain.TextBox_Input4.Text = "0,5"
+                oMain.TextBox_Input1.Focus()
+                Assert.Equal("0.5", oMain.TextBox_Input4.Text)
                 Messages.Clear()
                 Calculate(oMain, oMain.Button_MainCalc_1, "1000", "300", "310", "5", "0", "0", "0", "0")
                 Assert.Equal({"SYTEDEX – Kein Ergebnis|Mit diesen Eingabewerten gibt es kein Ergebnis."}, Messages)
@@ -215,6 +234,14 @@ Public Class MainTests
                 Assert.Equal("Help", oMain.RadioButton_Help.Text)
                 Assert.Equal("Total length L:", oMain.Label_Input1.Text)
                 Assert.Contains("Language" & vbTab & "en" & vbTab, File.ReadAllText(sAppDataFolder & "/RasterCalc/sytedex.ini"))
+                ' A settings file that cannot be written is reported.
+                File.Delete(sAppDataFolder & "/RasterCalc/sytedex.ini")
+                Directory.CreateDirectory(sAppDataFolder & "/RasterCalc/sytedex.ini")
+                Messages.Clear()
+                ' Applied from the dialog's own loop, so the harness's timer can close the message box.
+                WhenShown(Of frm_sytedex_settings)(Sub(f) f.BeginInvoke(New MethodInvoker(Sub() f.btn_Apply.PerformClick())))
+                oMain.Button_Settings_General.PerformClick()
+                Assert.Equal({"SYTEDEX - I/O error|The file  " & sAppDataFolder & "\RasterCalc\sytedex.ini  could not be opened!"}, Messages)
                 oMain.Close()
             End Sub)
     End Sub
