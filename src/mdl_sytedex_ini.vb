@@ -82,7 +82,7 @@ Module mdl_sytedex_ini
         Dim sKeyName As String
         DB_Load(sAppPath & "\ini\asm.ini", vbTab)
         For n As Integer = 0 To iDB_Field_ZeilenCount
-            sKeyName = Trim(Replace(sDB_Field(n, 0), vbLf, ""))
+            sKeyName = Trim(sDB_Field(n, 0))
             Select Case sKeyName
                 Case "" : Continue For
                 Case "other" : iASM_Other(0) = Val(sDB_Field(n, 1))
@@ -161,7 +161,7 @@ Module mdl_sytedex_ini
         Dim sKeyName As String
         DB_Load(sFName, vbTab)
         For n As Integer = 0 To iDB_Field_ZeilenCount
-            sKeyName = Trim(Replace(sDB_Field(n, 0), vbLf, ""))
+            sKeyName = Trim(sDB_Field(n, 0))
             Select Case sKeyName
                 Case "Language" : sLanguage = sDB_Field(n, 1)
                 Case "AutoUpdateCheck" : bSetAutoUpdateCheck = (sDB_Field(n, 1) = "1")
@@ -217,7 +217,7 @@ Module mdl_sytedex_ini
         DB_Load(sAppPath & "\lng\sytedex_" & sLanguage & ".lng", vbTab)
         For n As Integer = 0 To iDB_Field_ZeilenCount
             i = Val(sDB_Field(n, 1))
-            Select Case Trim(Replace(sDB_Field(n, 0), vbLf, ""))
+            Select Case Trim(sDB_Field(n, 0))
                 Case "General" : sLX_General(i) = sDB_Field(n, 2)
                 Case "General_Settings" : sLX_General_Settings(i) = sDB_Field(n, 2)
                 Case "Register" : sLX_Register(i) = sDB_Field(n, 2)
@@ -243,7 +243,7 @@ Module mdl_sytedex_ini
     Public Sub Order_Load()
         DB_Load(sAppDataFolder & "\order.ini", vbTab)
         For n As Integer = 0 To iDB_Field_ZeilenCount
-            Select Case Trim(Replace(sDB_Field(n, 0), vbLf, ""))
+            Select Case Trim(sDB_Field(n, 0))
                 Case "Company" : sOA_Company = sDB_Field(n, 1)
                 Case "Anrede" : sOA_Anrede = sDB_Field(n, 1)
                 Case "Vorname" : sOA_Vorname = sDB_Field(n, 1)
