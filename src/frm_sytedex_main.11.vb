@@ -54,12 +54,16 @@ Partial Public Class frm_sytedex_main
         ' zero.
         If dRC_Lges = 0 Then
             g.Dispose() : objBMP.Dispose()
+            pen_a.Dispose() : pen_b.Dispose() : pen_c.Dispose() : pen_d.Dispose() : pen_e.Dispose() : pen_f.Dispose()
+            PicArrowLeft.Dispose() : PicArrowRight.Dispose() : PicArrowUp.Dispose() : PicArrowDown.Dispose()
             Exit Sub
         End If
         ' Mode 2 draws bars of width x_dOL, so with zero there is nothing to place and the
         ' sketch is skipped.
         If iRC_Mode = 2 And x_dOL = 0 Then
             g.Dispose() : objBMP.Dispose()
+            pen_a.Dispose() : pen_b.Dispose() : pen_c.Dispose() : pen_d.Dispose() : pen_e.Dispose() : pen_f.Dispose()
+            PicArrowLeft.Dispose() : PicArrowRight.Dispose() : PicArrowUp.Dispose() : PicArrowDown.Dispose()
             Exit Sub
         End If
 
@@ -172,6 +176,8 @@ Partial Public Class frm_sytedex_main
         ' Used only for labels of vertical chains, together with the 180-degree turn applied
         ' before those are drawn.
         formatRot.FormatFlags = StringFormatFlags.DirectionVertical
+        ' One font for every label, released with the pens at the end.
+        Dim font_label As New Font("Arial", 10)
 
         Select Case iRC_Mode
             Case 1
@@ -224,7 +230,7 @@ Partial Public Class frm_sytedex_main
                 ' it.
                 g.DrawImage(PicArrowLeft, ar + 1, helper_y_offset + 97, 9, 7)
                 g.DrawImage(PicArrowRight, au - 9, helper_y_offset + 97, 9, 7)
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset + 85)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 85)
 
                 ' A zero margin gets no chain.
                 If x_dRA1 = 0 Then
@@ -251,7 +257,7 @@ Partial Public Class frm_sytedex_main
                         m_y_offset = ar + dGES_S1_Pix + 11
                     End If
 
-                    g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset + 45)
+                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 45)
                 End If
 
                 If x_dRA2 = 0 Then
@@ -273,7 +279,7 @@ Partial Public Class frm_sytedex_main
                         g.DrawImage(PicArrowLeft, au + 1, helper_y_offset + 57, 9, 7)
                         m_y_offset = au - dGES_S2_Pix - 15 - _l
                     End If
-                    g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset + 45)
+                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 45)
                 End If
 
                 If x_iN > 1 Then
@@ -301,7 +307,7 @@ Partial Public Class frm_sytedex_main
                         End If
 
                     End If
-                    g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset - 95)
+                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset - 95)
                 End If
 
                 dT_Pix = x_dT * faktor
@@ -342,7 +348,7 @@ Partial Public Class frm_sytedex_main
                     End If
                 End If
 
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset - 55)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset - 55)
             Case 2
 
                 ' Raised 10 px as in mode 1, although here the lowest chain reaches 145 px
@@ -405,7 +411,7 @@ Partial Public Class frm_sytedex_main
                 g.DrawImage(PicArrowLeft, ar + 1, helper_y_offset + 137, 9, 7)
                 g.DrawImage(PicArrowRight, au - 9, helper_y_offset + 137, 9, 7)
                 m_y_offset = helper_x_offset - Int(_l / 2)
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset + 125)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 125)
 
                 If x_dRA1 = 0 Then
                 Else
@@ -425,7 +431,7 @@ Partial Public Class frm_sytedex_main
                         m_y_offset = ar + dGES_S1_Pix + 11
                     End If
 
-                    g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset + 85)
+                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 85)
                 End If
 
                 If x_dRA2 = 0 Then
@@ -445,7 +451,7 @@ Partial Public Class frm_sytedex_main
                         g.DrawImage(PicArrowLeft, au + 1, helper_y_offset + 97, 9, 7)
                         m_y_offset = au - dGES_S2_Pix - 15 - _l
                     End If
-                    g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset + 85)
+                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 85)
                 End If
 
                 'Maß b Dir.-Q
@@ -466,7 +472,7 @@ Partial Public Class frm_sytedex_main
                     g.DrawImage(PicArrowLeft, ar + dGES_S1_Pix + dDOL + 1, helper_y_offset + 57, 9, 7)
                     m_y_offset = ar + dGES_S1_Pix + dDOL + 15
                 End If
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset + 45)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 45)
                 'Maß c Dir.-Q
                 g.DrawLine(pen_d, ar + dGES_S1_Pix + dDOL, helper_y_offset - 9, ar + dGES_S1_Pix + dDOL, helper_y_offset - 45)
                 g.DrawLine(pen_d, ar + dGES_S1_Pix + dDOL + dDZR, helper_y_offset - 9, ar + dGES_S1_Pix + dDOL + dDZR, helper_y_offset - 45)
@@ -483,7 +489,7 @@ Partial Public Class frm_sytedex_main
                     g.DrawImage(PicArrowLeft, ar + dGES_S1_Pix + dDOL + dDZR + 1, helper_y_offset - 43, 9, 7)
                     m_y_offset = ar + dGES_S1_Pix + dDOL + dDZR + 15
                 End If
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset - 55)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset - 55)
             Case 3, 5
                 'Polar: GES.MAß: langer Pfeil
                 rect_width = Convert.ToInt32(dRC_Lges1 * faktor)
@@ -605,7 +611,7 @@ Partial Public Class frm_sytedex_main
                     m_y_offset = rect_right + 15
                 End If
 
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, rect_bottom + 35)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_bottom + 35)
 
                 If x_dRA = 0 Then
                 Else
@@ -633,7 +639,7 @@ Partial Public Class frm_sytedex_main
                         g.DrawImage(PicArrowLeft, rect_left + dRA_Pix + 1, rect_bottom + 27, 9, 7)
                         m_y_offset = rect_left - 15 - _l
                     End If
-                    g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, rect_bottom + 15)
+                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_bottom + 15)
 
                     'Maß Aro/Arw rechts
                     g.DrawLine(pen_d, rect_right - dRA_Pix - 1, rect_bottom - dRA_Pix + 6, rect_right - dRA_Pix - 1, rect_bottom + 35)
@@ -655,7 +661,7 @@ Partial Public Class frm_sytedex_main
                         g.DrawImage(PicArrowLeft, rect_right + 1, rect_bottom + 27, 9, 7)
                         m_y_offset = rect_right + 15
                     End If
-                    g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, rect_bottom + 15)
+                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_bottom + 15)
                 End If
 
                 'Untere horizontale Maßkette
@@ -686,7 +692,7 @@ Partial Public Class frm_sytedex_main
                     m_y_offset = rect_right - dRA_Pix + 15
                 End If
 
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, rect_top - 55)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_top - 55)
 
                 'Maßkette an der von oben zweiten Linie nach unten zum nächsten  Kreuzungspunkt
                 tick_x = CInt(x_dT * faktor * (x_iN1 - 1)) + rect_left + dRA_Pix
@@ -720,7 +726,7 @@ Partial Public Class frm_sytedex_main
                     End If
                 End If
 
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, rect_top - 35)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_top - 35)
 
                 'Rechte vertikale Maßkette
                 'gestr. L.
@@ -891,7 +897,7 @@ Partial Public Class frm_sytedex_main
                 ' Ten slots are reserved. This layout fills at most indices 0 to 4, and any
                 ' slot never assigned keeps Nothing and offsets of 0.
                 For i = 0 To 9
-                    g.DrawString(arr_s1(i), New Font("Arial", 10), Brushes.Blue, arr_x_offset(i), arr_y_offset(i), formatRot)
+                    g.DrawString(arr_s1(i), font_label, Brushes.Blue, arr_x_offset(i), arr_y_offset(i), formatRot)
                 Next
 
             Case 4, 6
@@ -1073,7 +1079,7 @@ Partial Public Class frm_sytedex_main
                     m_y_offset = rect_right + 15
                 End If
 
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, rect_bottom + 35)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_bottom + 35)
 
                 If x_dRA = 0 Then
                 Else
@@ -1097,7 +1103,7 @@ Partial Public Class frm_sytedex_main
                         g.DrawImage(PicArrowLeft, rect_left + dRA_Pix + 1, rect_bottom + 27, 9, 7)
                         m_y_offset = rect_left - 15 - _l
                     End If
-                    g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, rect_bottom + 15)
+                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_bottom + 15)
 
                     'Maß Aro/Arw rechts
                     g.DrawLine(pen_d, rect_right - dRA_Pix - 1, rect_bottom - dRA_Pix + 1, rect_right - dRA_Pix - 1, rect_bottom + 35)
@@ -1119,7 +1125,7 @@ Partial Public Class frm_sytedex_main
                         g.DrawImage(PicArrowLeft, rect_right + 1, rect_bottom + 27, 9, 7)
                         m_y_offset = rect_right + 15
                     End If
-                    g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, rect_bottom + 15)
+                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_bottom + 15)
                 End If
 
                 'Maß b Dir.-Q
@@ -1144,7 +1150,7 @@ Partial Public Class frm_sytedex_main
                     m_y_offset = rect_left + dRA_Pix + iOL_Pix + 15
                 End If
 
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, rect_top - 55)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_top - 55)
 
                 'Maß c Dir.-Q
                 g.DrawLine(pen_d, Lx(2) - 1, rect_top + dRA_Pix - 2, Lx(2) - 1, rect_top - 25)
@@ -1169,7 +1175,7 @@ Partial Public Class frm_sytedex_main
                     m_y_offset = rect_left + dRA_Pix + iOLZR_Pix + 15
                 End If
 
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, rect_top - 35)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_top - 35)
 
                 'Rechte vertikale Maßkette
                 'gestr. L.
@@ -1320,7 +1326,7 @@ Partial Public Class frm_sytedex_main
                 g.TranslateTransform(CSng(PictureBox_Result_GFX.Width), CSng(PictureBox_Result_GFX.Height))
                 g.RotateTransform(180)
                 For i = 0 To 9
-                    g.DrawString(arr_s1(i), New Font("Arial", 10), Brushes.Blue, arr_x_offset(i), arr_y_offset(i), formatRot)
+                    g.DrawString(arr_s1(i), font_label, Brushes.Blue, arr_x_offset(i), arr_y_offset(i), formatRot)
                 Next
 
             Case 7
@@ -1347,7 +1353,7 @@ Partial Public Class frm_sytedex_main
 
                 g.DrawImage(PicArrowLeft, ar + 1, helper_y_offset + 97, 9, 7)
                 g.DrawImage(PicArrowRight, au - 9, helper_y_offset + 97, 9, 7)
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset + 85)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 85)
 
                 'Maß L1 links
                 g.DrawLine(pen_d, ar + iL1_Pix, helper_y_offset + 9, ar + iL1_Pix, helper_y_offset + 65)
@@ -1360,7 +1366,7 @@ Partial Public Class frm_sytedex_main
                 g.DrawImage(PicArrowRight, ar + iL1_Pix - 9, helper_y_offset + 57, 9, 7)
                 g.DrawImage(PicArrowLeft, ar + 1, helper_y_offset + 57, 9, 7)
                 m_y_offset = ar + Int(iL1_Pix / 2) - Int(_l / 2)
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset + 45)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 45)
 
                 'Maß L2 rechts
                 s = Math.Round(dGS_L2, iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -1372,7 +1378,7 @@ Partial Public Class frm_sytedex_main
                 ' at the L1 tick. The two agree when L1 plus L2 equals the total length.
                 ' Labels in modes 7 and 8 are always centred inside, with no fit check.
                 m_y_offset = au - Int(iL2_Pix / 2) - Int(_l / 2)
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset + 45)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 45)
             Case 8
                 helper_y_offset = helper_y_offset - 10
                 iL1_Pix = Convert.ToInt32(x_dL1 * faktor)
@@ -1398,7 +1404,7 @@ Partial Public Class frm_sytedex_main
 
                 g.DrawImage(PicArrowLeft, ar + 1, helper_y_offset + 97, 9, 7)
                 g.DrawImage(PicArrowRight, au - 9, helper_y_offset + 97, 9, 7)
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset + 85)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 85)
 
                 'Maß L1 links
                 g.DrawLine(pen_d, ar + iL1_Pix, helper_y_offset + 9, ar + iL1_Pix, helper_y_offset + 65)
@@ -1408,7 +1414,7 @@ Partial Public Class frm_sytedex_main
                 g.DrawImage(PicArrowRight, ar + iL1_Pix - 9, helper_y_offset + 57, 9, 7)
                 g.DrawImage(PicArrowLeft, ar + 1, helper_y_offset + 57, 9, 7)
                 m_y_offset = ar + Int(iL1_Pix / 2) - Int(_l / 2)
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset + 45)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 45)
 
                 'Maß L2 rechts
                 s = Math.Round(x_dL2, iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -1417,13 +1423,16 @@ Partial Public Class frm_sytedex_main
                 g.DrawImage(PicArrowLeft, ar + iL1_Pix + 1, helper_y_offset + 57, 9, 7)
                 g.DrawImage(PicArrowRight, au - 9, helper_y_offset + 57, 9, 7)
                 m_y_offset = au - Int(iL2_Pix / 2) - Int(_l / 2)
-                g.DrawString(s, New Font("Arial", 10), Brushes.Blue, m_y_offset, helper_y_offset + 45)
+                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 45)
 
         End Select
 
         ' The bitmap is handed to the picture box only after all drawing is done, so an early
         ' exit leaves the previous picture visible. The picture it replaces is released.
         g.Dispose()
+        pen_a.Dispose() : pen_b.Dispose() : pen_c.Dispose() : pen_d.Dispose() : pen_e.Dispose() : pen_f.Dispose()
+        PicArrowLeft.Dispose() : PicArrowRight.Dispose() : PicArrowUp.Dispose() : PicArrowDown.Dispose()
+        formatRot.Dispose() : font_label.Dispose()
         If PictureBox_Result_GFX.Image IsNot Nothing Then PictureBox_Result_GFX.Image.Dispose()
         PictureBox_Result_GFX.Image = objBMP
     End Sub
