@@ -58,7 +58,7 @@ Public Class frm_sytedex_intro
     ''' <summary>
     ''' Schliesst das Form.
     ''' </summary>
-    Private Sub frm_cbc_intro_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
+    Private Sub frm_sytedex_intro_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
         Me.Close()
     End Sub
 

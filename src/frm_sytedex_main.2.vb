@@ -181,7 +181,7 @@ Partial Public Class frm_sytedex_main
         Panel_TB_Top.Top = Panel_Top.Top + 30
 
         ' Main Panel
-        Panel_Main.Left = 3
+        Panel_Main.Left = iFormBorderWidth
         ' The main panel starts 1 pixel below the calculation toolbar.
         Panel_Main.Top = Panel_TB_MainCalc.Top + Panel_TB_MainCalc.Height + 1
         Button_XCalc.Visible = False
@@ -485,7 +485,7 @@ Partial Public Class frm_sytedex_main
         ' Sending WM_NCLBUTTONDOWN with hit-test code 2 (HTCAPTION) makes Windows treat the press
         ' as a press on a caption bar. Windows then runs its own move loop, so this borderless
         ' window drags like a normal one.
-        SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, 2, 0)
+        SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub
 
     Private Sub Panel_Top_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel_Top.MouseMove
@@ -496,7 +496,7 @@ Partial Public Class frm_sytedex_main
     Private Sub Label_Top_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label_Top.MouseDown
         If Me.WindowState = FormWindowState.Maximized Then Exit Sub
         ReleaseCapture()
-        SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, 2, 0)
+        SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub
 
     Private Sub Label_Top_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
@@ -528,7 +528,7 @@ Partial Public Class frm_sytedex_main
         Me.Cursor = System.Windows.Forms.Cursors.Arrow
     End Sub
 
-    Private Sub Panel_TB_Extras_Sub1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel_TB_MainCalc_Sub1.MouseMove
+    Private Sub Panel_TB_MainCalc_Sub1_MouseMove_1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel_TB_MainCalc_Sub1.MouseMove
         Me.Cursor = System.Windows.Forms.Cursors.Arrow
     End Sub
 

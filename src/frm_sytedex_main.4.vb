@@ -415,14 +415,14 @@ Partial Public Class frm_sytedex_main
     Private Sub View_Manager()
         ' die Hintergrundfarben der Modusbuttons setzen
         With Me
-            .Button_MainCalc_1.BackColor = Color.FromArgb(162, 162, 175)
-            .Button_MainCalc_2.BackColor = Color.FromArgb(162, 162, 175)
-            .Button_MainCalc_3.BackColor = Color.FromArgb(162, 162, 175)
-            .Button_MainCalc_4.BackColor = Color.FromArgb(162, 162, 175)
-            .Button_MainCalc_5.BackColor = Color.FromArgb(162, 162, 175)
-            .Button_MainCalc_6.BackColor = Color.FromArgb(162, 162, 175)
-            .Button_MainCalc_GS.BackColor = Color.FromArgb(162, 162, 175)
-            .Button_MainCalc_GZF.BackColor = Color.FromArgb(162, 162, 175)
+            .Button_MainCalc_1.BackColor = Button_BG_Color
+            .Button_MainCalc_2.BackColor = Button_BG_Color
+            .Button_MainCalc_3.BackColor = Button_BG_Color
+            .Button_MainCalc_4.BackColor = Button_BG_Color
+            .Button_MainCalc_5.BackColor = Button_BG_Color
+            .Button_MainCalc_6.BackColor = Button_BG_Color
+            .Button_MainCalc_GS.BackColor = Button_BG_Color
+            .Button_MainCalc_GZF.BackColor = Button_BG_Color
             Select Case iRC_Mode
                 Case 1 : .Button_MainCalc_1.BackColor = Color.FromArgb(221, 221, 227)
                 Case 2 : .Button_MainCalc_2.BackColor = Color.FromArgb(221, 221, 227)
