@@ -217,7 +217,7 @@ Partial Public Class frm_sytedex_main
                 ' Label width is estimated at 7 px per character of the string, so "2800"
                 ' counts as 28 px. Every placement choice below compares against this
                 ' estimate.
-                _l = Int(Len(s) * 7)
+                _l = Len(s) * 7
                 m_y_offset = helper_x_offset - CInt(_l / 2)
 
                 'horizontale Maßkette
@@ -271,7 +271,7 @@ Partial Public Class frm_sytedex_main
                     If _l < dGES_S2_Pix - 20 Then
                         g.DrawLine(pen_d, au, helper_y_offset + 60, au - dGES_S2_Pix, helper_y_offset + 60)
                         g.DrawImage(PicArrowRight, au - 9, helper_y_offset + 57, 9, 7)
-                        g.DrawImage(PicArrowLeft, au + (0 - dGES_S2_Pix) + 1, helper_y_offset + 57, 9, 7)
+                        g.DrawImage(PicArrowLeft, au - dGES_S2_Pix + 1, helper_y_offset + 57, 9, 7)
                         m_y_offset = au - Int(dGES_S2_Pix / 2) - Int(_l / 2)
                     Else
                         g.DrawLine(pen_d, au + 15, helper_y_offset + 60, au - dGES_S2_Pix - 15 - _l, helper_y_offset + 60)
@@ -443,7 +443,7 @@ Partial Public Class frm_sytedex_main
                     If _l < (dGES_S2_Pix - 20) Then
                         g.DrawLine(pen_d, au, helper_y_offset + 100, au - dGES_S2_Pix, helper_y_offset + 100)
                         g.DrawImage(PicArrowRight, au - 9, helper_y_offset + 97, 9, 7)
-                        g.DrawImage(PicArrowLeft, au + (0 - dGES_S2_Pix) + 1, helper_y_offset + 97, 9, 7)
+                        g.DrawImage(PicArrowLeft, au - dGES_S2_Pix + 1, helper_y_offset + 97, 9, 7)
                         m_y_offset = au - Int(dGES_S2_Pix / 2) - Int(_l / 2)
                     Else
                         g.DrawLine(pen_d, au + 15, helper_y_offset + 100, au - dGES_S2_Pix - 15 - _l, helper_y_offset + 100)
@@ -595,7 +595,7 @@ Partial Public Class frm_sytedex_main
                 'Unterste horizontale Maßkette
                 'gestr. L.
                 s = dRC_Lges1.ToString
-                _l = Int(Len(s) * 7)
+                _l = Len(s) * 7
                 g.DrawLine(pen_d, rect_left - 1, rect_bottom + 1, rect_left - 1, rect_bottom + 55)
                 g.DrawLine(pen_d, rect_right, rect_bottom + 1, rect_right, rect_bottom + 55)
 
@@ -731,7 +731,7 @@ Partial Public Class frm_sytedex_main
                 'Rechte vertikale Maßkette
                 'gestr. L.
                 s = dRC_Lges2.ToString
-                _l = Int(Len(s) * 7)
+                _l = Len(s) * 7
                 g.DrawLine(pen_d, rect_right + 1, rect_top - 1, rect_right + 55, rect_top - 1)
                 g.DrawLine(pen_d, rect_right + 1, rect_bottom, rect_right + 55, rect_bottom)
 
@@ -1063,7 +1063,7 @@ Partial Public Class frm_sytedex_main
                 'Unterste horizontale Maßkette
                 'gestr. L.
                 s = dRC_Lges1.ToString
-                _l = Int(Len(s) * 7)
+                _l = Len(s) * 7
                 g.DrawLine(pen_d, rect_left - 1, rect_bottom + 1, rect_left - 1, rect_bottom + 55)
                 g.DrawLine(pen_d, rect_right, rect_bottom + 1, rect_right, rect_bottom + 55)
 
@@ -1180,7 +1180,7 @@ Partial Public Class frm_sytedex_main
                 'Rechte vertikale Maßkette
                 'gestr. L.
                 s = dRC_Lges2.ToString
-                _l = Int(Len(s) * 7)
+                _l = Len(s) * 7
                 g.DrawLine(pen_d, rect_right + 1, rect_top - 1, rect_right + 55, rect_top - 1)
                 g.DrawLine(pen_d, rect_right + 1, rect_bottom, rect_right + 55, rect_bottom)
 
@@ -1342,7 +1342,7 @@ Partial Public Class frm_sytedex_main
 
                 'GES.MAß Maßzahl
                 s = dRC_Lges.ToString
-                _l = Int(Len(s) * 7)
+                _l = Len(s) * 7
                 m_y_offset = helper_x_offset - CInt(_l / 2)
 
                 'horizontale Maßkette
@@ -1393,7 +1393,7 @@ Partial Public Class frm_sytedex_main
                 s = Math.Round(dRC_Lges, iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
                 ' Mode 8 rounds and formats the total the same way. Mode 7 prints it with
                 ' plain ToString.
-                _l = Int(Len(s) * 7)
+                _l = Len(s) * 7
                 m_y_offset = helper_x_offset - CInt(_l / 2)
 
                 'horizontale Maßkette

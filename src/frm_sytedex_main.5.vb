@@ -346,7 +346,7 @@ Partial Public Class frm_sytedex_main
 
         ' A step of 0 would make the For j loop run forever and the division by TSW below fail, so
         ' the step is forced to at least 0.1.
-        If CDbl(dRC_TSW) < 0.1 Then
+        If dRC_TSW < 0.1 Then
             TextBox_Input4.Text = "0.1"
             iRC_ErrNr = 4
             GoTo InputError

@@ -201,7 +201,7 @@ RC3_Naechster_n_j:
                 sRC_Result(iRC_ResAnz, 3) = "= " & (iRC_n2 * dRC_Result(i, 1)).ToString
                 sRC_Result(iRC_ResAnz, 4) = dRC_Result(i, 2).ToString
                 sRC_Result(iRC_ResAnz, 5) = dRC_Result(i, 0).ToString
-                sRC_Result(iRC_ResAnz, 6) = iRC_n2.ToString.ToString
+                sRC_Result(iRC_ResAnz, 6) = iRC_n2.ToString
                 sRC_Result(iRC_ResAnz, 7) = dRC_Result(i, 1).ToString
                 Select Case iRC_Mode
                     Case 3

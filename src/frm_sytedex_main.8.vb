@@ -174,8 +174,8 @@ Partial Public Class frm_sytedex_main
                 ' The per-column maximum is taken below.
                 iRC_ErstWert(iRC_ResAnz, 0) = Len(Str(Int(dRC_Result(i1, 0)))) ' = anz1
                 iRC_ErstWert(iRC_ResAnz, 1) = Len(Str(Int(dRC_Result(i1, 0) - 1))) ' = (anz1-1)
-                iRC_ErstWert(iRC_ResAnz, 2) = Len(Str(Int(iRC_n2))) ' = anz2
-                iRC_ErstWert(iRC_ResAnz, 3) = Len(Str(Int(iRC_n2) - 1)) ' = (anz2-1)
+                iRC_ErstWert(iRC_ResAnz, 2) = Len(Str(iRC_n2)) ' = anz2
+                iRC_ErstWert(iRC_ResAnz, 3) = Len(Str(iRC_n2 - 1)) ' = (anz2-1)
                 iRC_ErstWert(iRC_ResAnz, 4) = Len(Str(Int(dRC_Result(i1, 3)))) ' = RA1
 
                 sRC_Result(iRC_ResAnz, 0) = dRC_Result(i1, 0).ToString & " x " & dRC_Result(i1, 1).ToString

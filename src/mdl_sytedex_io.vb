@@ -145,7 +145,7 @@ Module mdl_sytedex_io
                 Else
                     sDB_Field(n, 0) = Mid(sDB_IO_Field(i), 1, iFieldPos(1) - 1)
                     For m = 1 To j - 1
-                        sDB_Field(n, m) = Mid(sDB_IO_Field(i), iFieldPos(m) + 1, Int(iFieldPos(m + 1) - iFieldPos(m) - 1))
+                        sDB_Field(n, m) = Mid(sDB_IO_Field(i), iFieldPos(m) + 1, iFieldPos(m + 1) - iFieldPos(m) - 1)
                     Next
                     ' The length asked for is one more than what remains, and Mid stops at the
                     ' string end: "a;bc" has its separator at 2, asks for 3 characters and gets
@@ -242,9 +242,9 @@ Module mdl_sytedex_io
             writer.Write(sOut)
             sOut = "machine:" & vbTab & Environment.MachineName & vbCrLf
             writer.Write(sOut)
-            sOut = "lock-date:" & vbTab & Now().ToShortDateString().ToString() & vbCrLf
+            sOut = "lock-date:" & vbTab & Now().ToShortDateString() & vbCrLf
             writer.Write(sOut)
-            sOut = "lock-time:" & vbTab & Now().ToLongTimeString().ToString() & vbCrLf
+            sOut = "lock-time:" & vbTab & Now().ToLongTimeString() & vbCrLf
             writer.Write(sOut)
             sOut = "customer:" & vbTab & sKdNr & vbCrLf
             writer.Write(sOut)
