@@ -12,7 +12,6 @@ Partial Public Class frm_sytedex_main
         Dim Lx As Decimal()
         Dim Ly As Decimal()
         Dim som1, som2 As Decimal
-        Dim test1, test2 As Decimal
         Dim value1, value2 As Decimal
         Dim faktor, _xfaktor, _yfaktor As Decimal
         Dim dScale As Decimal
@@ -25,7 +24,7 @@ Partial Public Class frm_sytedex_main
         Dim dT_Pix As Integer
         Dim helper_x_offset, helper_y_offset As Integer
         Dim arr_x_offset(), arr_y_offset() As Integer
-        Dim _l, size As Integer
+        Dim _l As Integer
         Dim pensize_a, pensize_b, pensize_c As Integer
         Dim rect_width, rect_height, rect_left, rect_right, rect_top, rect_bottom As Integer
         Dim dRA_Pix, dd_l, tick_x, tick_y As Integer
@@ -83,10 +82,6 @@ Partial Public Class frm_sytedex_main
         ' al starts as the usable height, the box height minus twice ar.
         al = PictureBox_Result_GFX.Height - ar - ar
         workWidth = PictureBox_Result_GFX.Width - ar - ar
-        size = al
-        If workWidth < al Then
-            size = workWidth
-        End If
 
         faktor = 1
         _xfaktor = 1
@@ -961,8 +956,6 @@ Partial Public Class frm_sytedex_main
 
                     som1 = (Lx(x_iN1) - Lx(1)) * dScale
                     som2 = (Ly(x_iN2) - Ly(1)) * dScale
-                    test1 = iOL_Pix * dScale
-                    test2 = iZR_Pix * dScale
                     ' Needs x_iN1 and x_iN2 of at least 2. With 1 the Decimal division is by
                     ' zero, and Lx(1) and Lx(x_iN1) would be the same element.
                     value1 = som1 / (x_iN1 - 1)
@@ -1022,8 +1015,6 @@ Partial Public Class frm_sytedex_main
 
                     som1 = (Lx(x_iN1) - Lx(1)) * dScale
                     som2 = (Ly(x_iN2) - Ly(1)) * dScale
-                    test1 = iOL_Pix * dScale
-                    test2 = iZR_Pix * dScale
                     value1 = som1 / (x_iN1 - 1)
                     value2 = som2 / (x_iN2 - 1)
 

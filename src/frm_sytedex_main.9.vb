@@ -128,7 +128,6 @@ Partial Public Class frm_sytedex_main
     Private Sub Fill_DGV_Results()
 
         Dim sRow As String = "-"
-        Dim sValue As String = ""
         Dim m As Integer
         Dim n As Integer = 0
         ' Twenty slots cover the widest row, which has 13 values in modes 4 and 6.
@@ -278,10 +277,10 @@ Partial Public Class frm_sytedex_main
 
             Case 7
                 ' Invariant culture writes "." as the decimal separator whatever the system
-                ' locale. Math.Round throws if iDec is outside 0 to 15.
-                sValue = System.Math.Round(dGS_L, iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture) : s(0) = sValue
-                sValue = System.Math.Round(dGS_L1, iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture) : s(1) = sValue
-                sValue = System.Math.Round(dGS_L2, iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture) : s(2) = sValue
+                ' locale. Math.Round throws if iDec is outside 0 to 28.
+                s(0) = System.Math.Round(dGS_L, iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+                s(1) = System.Math.Round(dGS_L1, iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+                s(2) = System.Math.Round(dGS_L2, iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
                 With DGV_Results.Rows
                     ' Mode 7 always adds exactly one row, built from the three dGS values.
                     .Add(s(0), s(1), s(2))
@@ -293,8 +292,8 @@ Partial Public Class frm_sytedex_main
                 ' dGZF_Lz at the same index.
                 For m = 1 To iRC_ResAnz
                     s(0) = sRC_Result(m, 0)
-                    sValue = System.Math.Round(dGZF_az(m), iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture) : s(1) = sValue
-                    sValue = System.Math.Round(dGZF_Lz(m), iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture) : s(2) = sValue
+                    s(1) = System.Math.Round(dGZF_az(m), iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+                    s(2) = System.Math.Round(dGZF_Lz(m), iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
                     With DGV_Results.Rows
                         .Add(s(0), s(1), s(2))
                     End With

@@ -92,7 +92,6 @@ Public Class frm_sytedex_settings
     End Sub
 
     Private Sub ComboBox_Language_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox_Language.KeyPress
-        Dim iKey As Integer = Asc(e.KeyChar)
         ' Discards every key so the list can't be edited by typing, only picked.
         e.Handled = True
     End Sub
