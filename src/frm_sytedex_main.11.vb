@@ -16,7 +16,7 @@ Partial Public Class frm_sytedex_main
         Dim faktor, _xfaktor, _yfaktor As Decimal
         Dim dScale As Decimal
 
-        Dim i, j, _y_offset, _x_offset, m_x_offset, m_y_offset As Integer
+        Dim i, j, _x_offset, _y_offset, m_x_offset, m_y_offset As Integer
         Dim s As String
         Dim arr_s1() As String
         Dim ar, al, au, ao, workWidth As Integer
@@ -25,7 +25,7 @@ Partial Public Class frm_sytedex_main
         Dim helper_x_offset, helper_y_offset As Integer
         Dim arr_x_offset(), arr_y_offset() As Integer
         Dim _l As Integer
-        Dim pensize_a, pensize_b, pensize_c As Integer
+        Dim dist_a, dist_b, dist_c As Integer
         Dim rect_width, rect_height, rect_left, rect_right, rect_top, rect_bottom As Integer
         Dim dRA_Pix, dd_l, tick_x, tick_y As Integer
         Dim iOL_Pix, iZR_Pix, iOLZR_Pix As Integer
@@ -197,14 +197,13 @@ Partial Public Class frm_sytedex_main
                 g.DrawLine(pen_a, ar + dGES_S1_Pix, helper_y_offset - 7, ar + dGES_S1_Pix, helper_y_offset + 7)
                 g.DrawLine(pen_a, au - dGES_S2_Pix, helper_y_offset - 7, au - dGES_S2_Pix, helper_y_offset + 7)
 
-                ' _y_offset holds an x position here: the screen x where the first spacing
-                ' starts.
-                _y_offset = ar + dGES_S1_Pix
+                ' _x_offset is the screen x where the first spacing starts.
+                _x_offset = ar + dGES_S1_Pix
                 For i = 1 To x_iN - 1
                     ' Each tick is scaled from i directly, so rounding does not build up from
                     ' tick to tick. x_iN spacings need x_iN − 1 inner ticks.
                     dT_Pix = (x_dT * i) * faktor
-                    g.DrawLine(pen_a, _y_offset + dT_Pix, helper_y_offset - 7, _y_offset + dT_Pix, helper_y_offset + 7)
+                    g.DrawLine(pen_a, _x_offset + dT_Pix, helper_y_offset - 7, _x_offset + dT_Pix, helper_y_offset + 7)
                 Next i
 
                 'GES.MAß Maßzahl
@@ -213,7 +212,7 @@ Partial Public Class frm_sytedex_main
                 ' counts as 28 px. Every placement choice below compares against this
                 ' estimate.
                 _l = Len(s) * 7
-                m_y_offset = helper_x_offset - CInt(_l / 2)
+                m_x_offset = helper_x_offset - CInt(_l / 2)
 
                 'horizontale Maßkette
                 'gestr. L.
@@ -225,7 +224,7 @@ Partial Public Class frm_sytedex_main
                 ' it.
                 g.DrawImage(PicArrowLeft, ar + 1, helper_y_offset + 97, 9, 7)
                 g.DrawImage(PicArrowRight, au - 9, helper_y_offset + 97, 9, 7)
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 85)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset + 85)
 
                 ' A zero margin gets no chain.
                 If x_dRA1 = 0 Then
@@ -243,16 +242,16 @@ Partial Public Class frm_sytedex_main
                         g.DrawLine(pen_d, ar, helper_y_offset + 60, ar + dGES_S1_Pix, helper_y_offset + 60)
                         g.DrawImage(PicArrowRight, ar + dGES_S1_Pix - 9, helper_y_offset + 57, 9, 7)
                         g.DrawImage(PicArrowLeft, ar + 1, helper_y_offset + 57, 9, 7)
-                        m_y_offset = ar + Int(dGES_S1_Pix / 2) - Int(_l / 2)
+                        m_x_offset = ar + Int(dGES_S1_Pix / 2) - Int(_l / 2)
                     Else
                         ' When the label does not fit, it sits 11 px right of the margin tick.
                         g.DrawLine(pen_d, ar - 15, helper_y_offset + 60, ar + dGES_S1_Pix + 15 + _l, helper_y_offset + 60)
                         g.DrawImage(PicArrowRight, ar - 9, helper_y_offset + 57, 9, 7)
                         g.DrawImage(PicArrowLeft, ar + dGES_S1_Pix + 1, helper_y_offset + 57, 9, 7)
-                        m_y_offset = ar + dGES_S1_Pix + 11
+                        m_x_offset = ar + dGES_S1_Pix + 11
                     End If
 
-                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 45)
+                    g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset + 45)
                 End If
 
                 If x_dRA2 = 0 Then
@@ -267,14 +266,14 @@ Partial Public Class frm_sytedex_main
                         g.DrawLine(pen_d, au, helper_y_offset + 60, au - dGES_S2_Pix, helper_y_offset + 60)
                         g.DrawImage(PicArrowRight, au - 9, helper_y_offset + 57, 9, 7)
                         g.DrawImage(PicArrowLeft, au - dGES_S2_Pix + 1, helper_y_offset + 57, 9, 7)
-                        m_y_offset = au - Int(dGES_S2_Pix / 2) - Int(_l / 2)
+                        m_x_offset = au - Int(dGES_S2_Pix / 2) - Int(_l / 2)
                     Else
                         g.DrawLine(pen_d, au + 15, helper_y_offset + 60, au - dGES_S2_Pix - 15 - _l, helper_y_offset + 60)
                         g.DrawImage(PicArrowRight, au - dGES_S2_Pix - 9, helper_y_offset + 57, 9, 7)
                         g.DrawImage(PicArrowLeft, au + 1, helper_y_offset + 57, 9, 7)
-                        m_y_offset = au - dGES_S2_Pix - 15 - _l
+                        m_x_offset = au - dGES_S2_Pix - 15 - _l
                     End If
-                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 45)
+                    g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset + 45)
                 End If
 
                 If x_iN > 1 Then
@@ -288,21 +287,21 @@ Partial Public Class frm_sytedex_main
                         g.DrawLine(pen_d, ar + dGES_S1_Pix, helper_y_offset - 80, au - dGES_S2_Pix, helper_y_offset - 80)
                         g.DrawImage(PicArrowLeft, ar + dGES_S1_Pix + 1, helper_y_offset - 83, 9, 7)
                         g.DrawImage(PicArrowRight, au - dGES_S2_Pix - 9, helper_y_offset - 83, 9, 7)
-                        m_y_offset = ar + dGES_S1_Pix + Int((au - dGES_S2_Pix - dGES_S1_Pix) / 2) - Int(_l / 2) - 5
+                        m_x_offset = ar + dGES_S1_Pix + Int((au - dGES_S2_Pix - dGES_S1_Pix) / 2) - Int(_l / 2) - 5
                     Else
                         g.DrawImage(PicArrowLeft, au - dGES_S2_Pix + 1, helper_y_offset - 83, 9, 7)
                         g.DrawImage(PicArrowRight, ar + dGES_S1_Pix - 9, helper_y_offset - 83, 9, 7)
                         ' The label goes on the side with the wider margin.
                         If dGES_S1_Pix > dGES_S2_Pix Then
                             g.DrawLine(pen_d, ar + dGES_S1_Pix - 15 - _l, helper_y_offset - 80, au - dGES_S2_Pix + 15, helper_y_offset - 80)
-                            m_y_offset = ar + dGES_S1_Pix - 15 - _l
+                            m_x_offset = ar + dGES_S1_Pix - 15 - _l
                         Else
                             g.DrawLine(pen_d, ar + dGES_S1_Pix - 15, helper_y_offset - 80, au - dGES_S2_Pix + 15 + _l, helper_y_offset - 80)
-                            m_y_offset = au - dGES_S2_Pix + 15
+                            m_x_offset = au - dGES_S2_Pix + 15
                         End If
 
                     End If
-                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset - 95)
+                    g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset - 95)
                 End If
 
                 dT_Pix = x_dT * faktor
@@ -328,7 +327,7 @@ Partial Public Class frm_sytedex_main
                         g.DrawImage(PicArrowRight, au - dGES_S2_Pix - 9, helper_y_offset - 43, 9, 7)
                     End If
                     g.DrawImage(PicArrowLeft, ar + dGES_S1_Pix + 1, helper_y_offset - 43, 9, 7)
-                    m_y_offset = ar + dGES_S1_Pix + Int(dT_Pix / 2) - Int(_l / 2)
+                    m_x_offset = ar + dGES_S1_Pix + Int(dT_Pix / 2) - Int(_l / 2)
                 Else
                     g.DrawImage(PicArrowRight, ar + dGES_S1_Pix - 9, helper_y_offset - 43, 9, 7)
                     g.DrawImage(PicArrowLeft, ar + dGES_S1_Pix + dT_Pix + 1, helper_y_offset - 43, 9, 7)
@@ -336,14 +335,14 @@ Partial Public Class frm_sytedex_main
                     ' right of the spacing.
                     If dGES_S1_Pix < _l Then
                         g.DrawLine(pen_d, ar + dGES_S1_Pix - 15, helper_y_offset - 40, ar + dGES_S1_Pix + dT_Pix + 15 + _l, helper_y_offset - 40)
-                        m_y_offset = ar + dGES_S1_Pix + dT_Pix + 15
+                        m_x_offset = ar + dGES_S1_Pix + dT_Pix + 15
                     Else
                         g.DrawLine(pen_d, ar + dGES_S1_Pix - 15 - _l, helper_y_offset - 40, ar + dGES_S1_Pix + dT_Pix + 15, helper_y_offset - 40)
-                        m_y_offset = ar + dGES_S1_Pix - 15 - _l
+                        m_x_offset = ar + dGES_S1_Pix - 15 - _l
                     End If
                 End If
 
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset - 55)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset - 55)
             Case 2
 
                 ' Raised 10 px as in mode 1, although here the lowest chain reaches 145 px
@@ -364,16 +363,16 @@ Partial Public Class frm_sytedex_main
 
                 'kleiner Pfeil
                 'zeichne Rechtecke pro Eichmaß
-                _y_offset = ar + dGES_S1_Pix
+                _x_offset = ar + dGES_S1_Pix
                 ' Bars start after the rounded left margin and advance by bar width plus gap.
                 ' The first bar is not advanced.
                 For i = 1 To x_iN
                     If i > 1 Then
-                        _y_offset = _y_offset + dDOL + dDZR
+                        _x_offset = _x_offset + dDOL + dDZR
                     End If
                     ' Bars are 12 px tall, centred on the main line, and at least 1 px wide, as the
                     ' brush takes no empty rectangle.
-                    Dim r1 As New Rectangle(_y_offset, helper_y_offset - 6, Math.Max(dDOL, 1), 12)
+                    Dim r1 As New Rectangle(_x_offset, helper_y_offset - 6, Math.Max(dDOL, 1), 12)
                     ' A brush is created for every bar, so each one is disposed in Finally,
                     ' even if FillRectangle throws.
                     Dim fade As New Drawing2D.LinearGradientBrush(r1, Color.FromArgb(75, 83, 109), Color.FromArgb(53, 58, 69), Drawing2D.LinearGradientMode.Vertical)
@@ -391,7 +390,7 @@ Partial Public Class frm_sytedex_main
                 ' absorbed here. Example: faktor 0.5 with x_dOL 25 and x_dZR 25 gives steps of
                 ' 12 + 12 px instead of 25, so four bars end 3.5 px short of the exact
                 ' position.
-                dGES_S2_Pix = au - _y_offset - dDOL
+                dGES_S2_Pix = au - _x_offset - dDOL
 
                 'GES.MAß Maßzahl
                 s = dRC_Lges.ToString
@@ -405,8 +404,8 @@ Partial Public Class frm_sytedex_main
 
                 g.DrawImage(PicArrowLeft, ar + 1, helper_y_offset + 137, 9, 7)
                 g.DrawImage(PicArrowRight, au - 9, helper_y_offset + 137, 9, 7)
-                m_y_offset = helper_x_offset - Int(_l / 2)
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 125)
+                m_x_offset = helper_x_offset - Int(_l / 2)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset + 125)
 
                 If x_dRA1 = 0 Then
                 Else
@@ -418,15 +417,15 @@ Partial Public Class frm_sytedex_main
                         g.DrawLine(pen_d, ar, helper_y_offset + 100, ar + dGES_S1_Pix, helper_y_offset + 100)
                         g.DrawImage(PicArrowRight, ar + dGES_S1_Pix - 9, helper_y_offset + 97, 9, 7)
                         g.DrawImage(PicArrowLeft, ar + 1, helper_y_offset + 97, 9, 7)
-                        m_y_offset = ar + Int(dGES_S1_Pix / 2) - Int(_l / 2)
+                        m_x_offset = ar + Int(dGES_S1_Pix / 2) - Int(_l / 2)
                     Else
                         g.DrawLine(pen_d, ar - 15, helper_y_offset + 100, ar + dGES_S1_Pix + 15 + _l, helper_y_offset + 100)
                         g.DrawImage(PicArrowRight, ar - 9, helper_y_offset + 97, 9, 7)
                         g.DrawImage(PicArrowLeft, ar + dGES_S1_Pix + 1, helper_y_offset + 97, 9, 7)
-                        m_y_offset = ar + dGES_S1_Pix + 11
+                        m_x_offset = ar + dGES_S1_Pix + 11
                     End If
 
-                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 85)
+                    g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset + 85)
                 End If
 
                 If x_dRA2 = 0 Then
@@ -439,14 +438,14 @@ Partial Public Class frm_sytedex_main
                         g.DrawLine(pen_d, au, helper_y_offset + 100, au - dGES_S2_Pix, helper_y_offset + 100)
                         g.DrawImage(PicArrowRight, au - 9, helper_y_offset + 97, 9, 7)
                         g.DrawImage(PicArrowLeft, au - dGES_S2_Pix + 1, helper_y_offset + 97, 9, 7)
-                        m_y_offset = au - Int(dGES_S2_Pix / 2) - Int(_l / 2)
+                        m_x_offset = au - Int(dGES_S2_Pix / 2) - Int(_l / 2)
                     Else
                         g.DrawLine(pen_d, au + 15, helper_y_offset + 100, au - dGES_S2_Pix - 15 - _l, helper_y_offset + 100)
                         g.DrawImage(PicArrowRight, au - dGES_S2_Pix - 9, helper_y_offset + 97, 9, 7)
                         g.DrawImage(PicArrowLeft, au + 1, helper_y_offset + 97, 9, 7)
-                        m_y_offset = au - dGES_S2_Pix - 15 - _l
+                        m_x_offset = au - dGES_S2_Pix - 15 - _l
                     End If
-                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 85)
+                    g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset + 85)
                 End If
 
                 'Maß b Dir.-Q
@@ -460,14 +459,14 @@ Partial Public Class frm_sytedex_main
                     g.DrawLine(pen_d, ar + dGES_S1_Pix, helper_y_offset + 60, ar + dGES_S1_Pix + dDOL, helper_y_offset + 60)
                     g.DrawImage(PicArrowRight, ar + dGES_S1_Pix + dDOL - 9, helper_y_offset + 57, 9, 7)
                     g.DrawImage(PicArrowLeft, ar + dGES_S1_Pix + 1, helper_y_offset + 57, 9, 7)
-                    m_y_offset = ar + dGES_S1_Pix + Int(dDOL / 2) - Int(_l / 2)
+                    m_x_offset = ar + dGES_S1_Pix + Int(dDOL / 2) - Int(_l / 2)
                 Else
                     g.DrawLine(pen_d, ar + dGES_S1_Pix - 15, helper_y_offset + 60, ar + dGES_S1_Pix + dDOL + 15 + _l, helper_y_offset + 60)
                     g.DrawImage(PicArrowRight, ar + dGES_S1_Pix - 9, helper_y_offset + 57, 9, 7)
                     g.DrawImage(PicArrowLeft, ar + dGES_S1_Pix + dDOL + 1, helper_y_offset + 57, 9, 7)
-                    m_y_offset = ar + dGES_S1_Pix + dDOL + 15
+                    m_x_offset = ar + dGES_S1_Pix + dDOL + 15
                 End If
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 45)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset + 45)
                 'Maß c Dir.-Q
                 g.DrawLine(pen_d, ar + dGES_S1_Pix + dDOL, helper_y_offset - 9, ar + dGES_S1_Pix + dDOL, helper_y_offset - 45)
                 g.DrawLine(pen_d, ar + dGES_S1_Pix + dDOL + dDZR, helper_y_offset - 9, ar + dGES_S1_Pix + dDOL + dDZR, helper_y_offset - 45)
@@ -477,14 +476,14 @@ Partial Public Class frm_sytedex_main
                     g.DrawLine(pen_d, ar + dGES_S1_Pix + dDOL, helper_y_offset - 40, ar + dGES_S1_Pix + dDOL + dDZR, helper_y_offset - 40)
                     g.DrawImage(PicArrowRight, ar + dGES_S1_Pix + dDOL + dDZR - 9, helper_y_offset - 43, 9, 7)
                     g.DrawImage(PicArrowLeft, ar + dGES_S1_Pix + dDOL + 1, helper_y_offset - 43, 9, 7)
-                    m_y_offset = ar + dGES_S1_Pix + dDOL + Int(dDZR / 2) - Int(_l / 2)
+                    m_x_offset = ar + dGES_S1_Pix + dDOL + Int(dDZR / 2) - Int(_l / 2)
                 Else
                     g.DrawLine(pen_d, ar + dGES_S1_Pix + dDOL - 15, helper_y_offset - 40, ar + dGES_S1_Pix + dDOL + dDZR + 15 + _l, helper_y_offset - 40)
                     g.DrawImage(PicArrowRight, ar + dGES_S1_Pix + dDOL - 9, helper_y_offset - 43, 9, 7)
                     g.DrawImage(PicArrowLeft, ar + dGES_S1_Pix + dDOL + dDZR + 1, helper_y_offset - 43, 9, 7)
-                    m_y_offset = ar + dGES_S1_Pix + dDOL + dDZR + 15
+                    m_x_offset = ar + dGES_S1_Pix + dDOL + dDZR + 15
                 End If
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset - 55)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset - 55)
             Case 3, 5
                 'Polar: GES.MAß: langer Pfeil
                 rect_width = Convert.ToInt32(dRC_Lges1 * faktor)
@@ -500,9 +499,9 @@ Partial Public Class frm_sytedex_main
                 'ARO oder ARW zeichnen
                 dRA_Pix = Convert.ToInt32(x_dRA * faktor)
 
-                pensize_a = 1
+                dist_a = 1
                 If x_iN1 > 0 Then
-                    pensize_a = (rect_width - dRA_Pix - dRA_Pix) / x_iN1 * faktor
+                    dist_a = (rect_width - dRA_Pix - dRA_Pix) / x_iN1 * faktor
                 End If
 
                 'RECHTECK-LINIEN (Aro,Arw) - gestrichelt
@@ -513,13 +512,13 @@ Partial Public Class frm_sytedex_main
                 g.DrawLine(pen_e, rect_left + dRA_Pix, rect_top + dRA_Pix - 4, rect_left + dRA_Pix, rect_bottom - dRA_Pix + 5)
                 g.DrawLine(pen_e, rect_right - dRA_Pix - 1, rect_top + dRA_Pix - 4, rect_right - dRA_Pix - 1, rect_bottom - dRA_Pix + 5)
                 'RECHTECK-PUNKTE (Aro,Arw) - durchgezogen
-                _y_offset = rect_left + dRA_Pix
-                _x_offset = rect_top + dRA_Pix
+                _x_offset = rect_left + dRA_Pix
+                _y_offset = rect_top + dRA_Pix
                 ' Each point is a 2×2 ellipse shifted 1 px to centre on its position. Right
                 ' and bottom points use −2 because those margin lines sit 1 px further in.
-                g.DrawEllipse(pen_b, _y_offset - 1, _x_offset - 1, 2, 2)
-                g.DrawEllipse(pen_b, _y_offset - 1, rect_bottom - dRA_Pix - 2, 2, 2)
-                g.DrawEllipse(pen_b, rect_right - dRA_Pix - 2, _x_offset - 1, 2, 2)
+                g.DrawEllipse(pen_b, _x_offset - 1, _y_offset - 1, 2, 2)
+                g.DrawEllipse(pen_b, _x_offset - 1, rect_bottom - dRA_Pix - 2, 2, 2)
+                g.DrawEllipse(pen_b, rect_right - dRA_Pix - 2, _y_offset - 1, 2, 2)
                 g.DrawEllipse(pen_b, rect_right - dRA_Pix - 2, rect_bottom - dRA_Pix - 2, 2, 2)
 
                 ' Mode 3 marks the grid only along the margin lines, with short ticks and
@@ -529,58 +528,58 @@ Partial Public Class frm_sytedex_main
                     For i = 1 To x_iN1 - 1
                         ' The position is scaled from i each time, so rounding does not build
                         ' up along the row.
-                        pensize_a = Convert.ToInt32(x_dT * i * faktor)
-                        g.DrawLine(pen_e, _y_offset + pensize_a, _x_offset - 4, _y_offset + pensize_a, _x_offset + 5)
-                        g.DrawLine(pen_e, _y_offset + pensize_a, rect_bottom - dRA_Pix - 5, _y_offset + pensize_a, rect_bottom - dRA_Pix + 4)
-                        g.DrawEllipse(pen_b, _y_offset + pensize_a - 1, _x_offset - 1, 2, 2)
-                        g.DrawEllipse(pen_b, _y_offset + pensize_a - 1, rect_bottom - dRA_Pix - 2, 2, 2)
+                        dist_a = Convert.ToInt32(x_dT * i * faktor)
+                        g.DrawLine(pen_e, _x_offset + dist_a, _y_offset - 4, _x_offset + dist_a, _y_offset + 5)
+                        g.DrawLine(pen_e, _x_offset + dist_a, rect_bottom - dRA_Pix - 5, _x_offset + dist_a, rect_bottom - dRA_Pix + 4)
+                        g.DrawEllipse(pen_b, _x_offset + dist_a - 1, _y_offset - 1, 2, 2)
+                        g.DrawEllipse(pen_b, _x_offset + dist_a - 1, rect_bottom - dRA_Pix - 2, 2, 2)
                     Next
                     For i = 1 To x_iN2 - 1
-                        pensize_a = Convert.ToInt32(x_dT * i * faktor)
-                        g.DrawLine(pen_e, _y_offset - 4, _x_offset + pensize_a, _y_offset + 5, _x_offset + pensize_a)
-                        g.DrawLine(pen_e, rect_right - dRA_Pix - 5, _x_offset + pensize_a, rect_right - dRA_Pix + 4, _x_offset + pensize_a)
-                        g.DrawEllipse(pen_b, _y_offset - 1, _x_offset + pensize_a - 1, 2, 2)
-                        g.DrawEllipse(pen_b, rect_right - dRA_Pix - 2, _x_offset + pensize_a - 1, 2, 2)
+                        dist_a = Convert.ToInt32(x_dT * i * faktor)
+                        g.DrawLine(pen_e, _x_offset - 4, _y_offset + dist_a, _x_offset + 5, _y_offset + dist_a)
+                        g.DrawLine(pen_e, rect_right - dRA_Pix - 5, _y_offset + dist_a, rect_right - dRA_Pix + 4, _y_offset + dist_a)
+                        g.DrawEllipse(pen_b, _x_offset - 1, _y_offset + dist_a - 1, 2, 2)
+                        g.DrawEllipse(pen_b, rect_right - dRA_Pix - 2, _y_offset + dist_a - 1, 2, 2)
                     Next
                 Else
                     ' With one column, only the horizontal lines and their edge points are
                     ' drawn.
                     If x_iN1 = 1 Then
                         For i = 1 To x_iN2 - 1
-                            pensize_b = Convert.ToInt32(x_dT * i * faktor)
-                            g.DrawLine(pen_e, rect_left + dRA_Pix - 4, _x_offset + pensize_b, rect_right - dRA_Pix + 5, _x_offset + pensize_b)
+                            dist_b = Convert.ToInt32(x_dT * i * faktor)
+                            g.DrawLine(pen_e, rect_left + dRA_Pix - 4, _y_offset + dist_b, rect_right - dRA_Pix + 5, _y_offset + dist_b)
                         Next
                         For i = 1 To x_iN2 - 1
-                            pensize_b = Convert.ToInt32(x_dT * i * faktor)
-                            g.DrawEllipse(pen_b, _y_offset - 1, _x_offset + pensize_b - 1, 2, 2)
-                            g.DrawEllipse(pen_b, rect_right - dRA_Pix - 2, _x_offset + pensize_b - 1, 2, 2)
+                            dist_b = Convert.ToInt32(x_dT * i * faktor)
+                            g.DrawEllipse(pen_b, _x_offset - 1, _y_offset + dist_b - 1, 2, 2)
+                            g.DrawEllipse(pen_b, rect_right - dRA_Pix - 2, _y_offset + dist_b - 1, 2, 2)
                         Next
                     Else
                         For i = 1 To x_iN1 - 1
-                            pensize_c = Convert.ToInt32(x_dT * i * faktor)
-                            g.DrawLine(pen_e, _y_offset + pensize_c, rect_top + dRA_Pix - 4, _y_offset + pensize_c, rect_bottom - dRA_Pix + 5)
+                            dist_c = Convert.ToInt32(x_dT * i * faktor)
+                            g.DrawLine(pen_e, _x_offset + dist_c, rect_top + dRA_Pix - 4, _x_offset + dist_c, rect_bottom - dRA_Pix + 5)
                             'Waagekrechte
 
                             For j = 1 To x_iN2 - 1
-                                pensize_b = Convert.ToInt32(x_dT * j * faktor)
-                                g.DrawLine(pen_e, rect_left + dRA_Pix - 4, _x_offset + pensize_b, rect_right - dRA_Pix + 5, _x_offset + pensize_b)
+                                dist_b = Convert.ToInt32(x_dT * j * faktor)
+                                g.DrawLine(pen_e, rect_left + dRA_Pix - 4, _y_offset + dist_b, rect_right - dRA_Pix + 5, _y_offset + dist_b)
                             Next
                         Next
 
                         For i = 1 To x_iN1 - 1
-                            pensize_c = Convert.ToInt32(x_dT * i * faktor)
-                            g.DrawEllipse(pen_b, _y_offset + pensize_c - 1, _x_offset - 1, 2, 2)
-                            g.DrawEllipse(pen_b, _y_offset + pensize_c - 1, rect_bottom - dRA_Pix - 2, 2, 2)
+                            dist_c = Convert.ToInt32(x_dT * i * faktor)
+                            g.DrawEllipse(pen_b, _x_offset + dist_c - 1, _y_offset - 1, 2, 2)
+                            g.DrawEllipse(pen_b, _x_offset + dist_c - 1, rect_bottom - dRA_Pix - 2, 2, 2)
 
                             For j = 1 To x_iN2 - 1
-                                pensize_b = Convert.ToInt32(x_dT * j * faktor)
-                                g.DrawEllipse(pen_b, _y_offset + pensize_c - 1, _x_offset + pensize_b - 1, 2, 2)
+                                dist_b = Convert.ToInt32(x_dT * j * faktor)
+                                g.DrawEllipse(pen_b, _x_offset + dist_c - 1, _y_offset + dist_b - 1, 2, 2)
 
                                 ' Points on the left and right margin lines are drawn only in
                                 ' the first column pass, so each one is drawn once.
                                 If i = 1 Then
-                                    g.DrawEllipse(pen_b, _y_offset - 1, _x_offset + pensize_b - 1, 2, 2)
-                                    g.DrawEllipse(pen_b, rect_right - dRA_Pix - 2, _x_offset + pensize_b - 1, 2, 2)
+                                    g.DrawEllipse(pen_b, _x_offset - 1, _y_offset + dist_b - 1, 2, 2)
+                                    g.DrawEllipse(pen_b, rect_right - dRA_Pix - 2, _y_offset + dist_b - 1, 2, 2)
                                 End If
                             Next
                         Next
@@ -598,15 +597,15 @@ Partial Public Class frm_sytedex_main
                     g.DrawLine(pen_d, rect_left - 1, rect_bottom + 50, rect_right, rect_bottom + 50) 'Mittige Maßlinie
                     g.DrawImage(PicArrowLeft, rect_left, rect_bottom + 47, 9, 7)
                     g.DrawImage(PicArrowRight, rect_right - 9, rect_bottom + 47, 9, 7)
-                    m_y_offset = CInt(rect_left + rect_width / 2) - CInt(_l / 2)
+                    m_x_offset = CInt(rect_left + rect_width / 2) - CInt(_l / 2)
                 Else
                     g.DrawLine(pen_d, rect_left - 1 - 15, rect_bottom + 50, rect_right + 15 + _l, rect_bottom + 50) 'Mittige Maßlinie
                     g.DrawImage(PicArrowLeft, rect_right + 1, rect_bottom + 47, 9, 7)
                     g.DrawImage(PicArrowRight, rect_left - 1 - 9, rect_bottom + 47, 9, 7)
-                    m_y_offset = rect_right + 15
+                    m_x_offset = rect_right + 15
                 End If
 
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_bottom + 35)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, rect_bottom + 35)
 
                 If x_dRA = 0 Then
                 Else
@@ -622,19 +621,19 @@ Partial Public Class frm_sytedex_main
                         g.DrawLine(pen_d, rect_left, rect_bottom + 30, rect_left + dRA_Pix, rect_bottom + 30)
                         g.DrawImage(PicArrowRight, rect_left + dRA_Pix - 9, rect_bottom + 27, 9, 7)
                         g.DrawImage(PicArrowLeft, rect_left, rect_bottom + 27, 9, 7)
-                        m_y_offset = rect_left + Int(dRA_Pix / 2) - Int(_l / 2)
+                        m_x_offset = rect_left + Int(dRA_Pix / 2) - Int(_l / 2)
                     ElseIf _l < dRA_Pix - 2 Then
                         g.DrawLine(pen_d, rect_left - 15, rect_bottom + 30, rect_left + dRA_Pix + 15, rect_bottom + 30)
                         g.DrawImage(PicArrowRight, rect_left - 10, rect_bottom + 27, 9, 7)
                         g.DrawImage(PicArrowLeft, rect_left + dRA_Pix + 1, rect_bottom + 27, 9, 7)
-                        m_y_offset = rect_left + Int(dRA_Pix / 2) - Int(_l / 2)
+                        m_x_offset = rect_left + Int(dRA_Pix / 2) - Int(_l / 2)
                     Else
                         g.DrawLine(pen_d, rect_left - 15 - _l, rect_bottom + 30, rect_left + dRA_Pix + 15, rect_bottom + 30)
                         g.DrawImage(PicArrowRight, rect_left - 10, rect_bottom + 27, 9, 7)
                         g.DrawImage(PicArrowLeft, rect_left + dRA_Pix + 1, rect_bottom + 27, 9, 7)
-                        m_y_offset = rect_left - 15 - _l
+                        m_x_offset = rect_left - 15 - _l
                     End If
-                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_bottom + 15)
+                    g.DrawString(s, font_label, Brushes.Blue, m_x_offset, rect_bottom + 15)
 
                     'Maß Aro/Arw rechts
                     g.DrawLine(pen_d, rect_right - dRA_Pix - 1, rect_bottom - dRA_Pix + 6, rect_right - dRA_Pix - 1, rect_bottom + 35)
@@ -644,19 +643,19 @@ Partial Public Class frm_sytedex_main
                         g.DrawLine(pen_d, rect_right, rect_bottom + 30, rect_right - dRA_Pix - 1, rect_bottom + 30)
                         g.DrawImage(PicArrowRight, rect_right - 9, rect_bottom + 27, 9, 7)
                         g.DrawImage(PicArrowLeft, rect_right - dRA_Pix, rect_bottom + 27, 9, 7)
-                        m_y_offset = rect_right - Int(dRA_Pix / 2) - Int(_l / 2)
+                        m_x_offset = rect_right - Int(dRA_Pix / 2) - Int(_l / 2)
                     ElseIf _l < dRA_Pix - 2 Then
                         g.DrawLine(pen_d, rect_right - dRA_Pix - 15, rect_bottom + 30, rect_right + 15, rect_bottom + 30)
                         g.DrawImage(PicArrowRight, rect_right - dRA_Pix - 10, rect_bottom + 27, 9, 7)
                         g.DrawImage(PicArrowLeft, rect_right + 1, rect_bottom + 27, 9, 7)
-                        m_y_offset = rect_right - Int(dRA_Pix / 2) - Int(_l / 2)
+                        m_x_offset = rect_right - Int(dRA_Pix / 2) - Int(_l / 2)
                     Else
                         g.DrawLine(pen_d, rect_right - dRA_Pix - 15, rect_bottom + 30, rect_right + _l + 15, rect_bottom + 30)
                         g.DrawImage(PicArrowRight, rect_right - dRA_Pix - 10, rect_bottom + 27, 9, 7)
                         g.DrawImage(PicArrowLeft, rect_right + 1, rect_bottom + 27, 9, 7)
-                        m_y_offset = rect_right + 15
+                        m_x_offset = rect_right + 15
                     End If
-                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_bottom + 15)
+                    g.DrawString(s, font_label, Brushes.Blue, m_x_offset, rect_bottom + 15)
                 End If
 
                 'Untere horizontale Maßkette
@@ -674,37 +673,37 @@ Partial Public Class frm_sytedex_main
                     g.DrawLine(pen_d, rect_left + dRA_Pix, rect_top - 40, rect_right - dRA_Pix - 1, rect_top - 40) 'Mittige Maßlinie
                     g.DrawImage(PicArrowLeft, rect_left + dRA_Pix + 1, rect_top - 43, 9, 7)
                     g.DrawImage(PicArrowRight, rect_right - dRA_Pix - 10, rect_top - 43, 9, 7)
-                    m_y_offset = rect_left + dRA_Pix + Int(dd_l / 2) - Int(_l / 2)
+                    m_x_offset = rect_left + dRA_Pix + Int(dd_l / 2) - Int(_l / 2)
                 ElseIf _l < dd_l - 2 Then
                     g.DrawLine(pen_d, rect_left + dRA_Pix - 15, rect_top - 40, rect_right - dRA_Pix - 1 + 15, rect_top - 40)
                     g.DrawImage(PicArrowRight, rect_left + dRA_Pix - 9, rect_top - 43, 9, 7)
                     g.DrawImage(PicArrowLeft, rect_right - dRA_Pix + 1, rect_top - 43, 9, 7)
-                    m_y_offset = rect_left + dRA_Pix + Int(dd_l / 2) - Int(_l / 2)
+                    m_x_offset = rect_left + dRA_Pix + Int(dd_l / 2) - Int(_l / 2)
                 Else
                     g.DrawLine(pen_d, rect_left + dRA_Pix - 15, rect_top - 40, rect_right - dRA_Pix - 1 + 15 + _l, rect_top - 40)
                     g.DrawImage(PicArrowRight, rect_left + dRA_Pix - 9, rect_top - 43, 9, 7)
                     g.DrawImage(PicArrowLeft, rect_right - dRA_Pix + 1, rect_top - 43, 9, 7)
-                    m_y_offset = rect_right - dRA_Pix + 15
+                    m_x_offset = rect_right - dRA_Pix + 15
                 End If
 
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_top - 55)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, rect_top - 55)
 
                 'Maßkette an der von oben zweiten Linie nach unten zum nächsten  Kreuzungspunkt
                 tick_x = CInt(x_dT * faktor * (x_iN1 - 1)) + rect_left + dRA_Pix
-                pensize_a = Convert.ToInt32(x_dT * faktor)
+                dist_a = Convert.ToInt32(x_dT * faktor)
                 g.DrawLine(pen_d, tick_x, rect_top + dRA_Pix - 6, tick_x, rect_top - 25) 'Maßlinie links
                 s = x_dT.ToString
                 _l = Len(s) * 7
-                If _l < pensize_a - 20 Then
+                If _l < dist_a - 20 Then
                     g.DrawLine(pen_d, tick_x, rect_top - 20, rect_right - dRA_Pix - 1, rect_top - 20) 'Mittige Maßlinie
                     g.DrawImage(PicArrowLeft, tick_x + 1, rect_top - 23, 9, 7)
                     g.DrawImage(PicArrowRight, rect_right - dRA_Pix - 10, rect_top - 23, 9, 7)
-                    m_y_offset = tick_x + Int(pensize_a / 2) - Int(_l / 2)
-                ElseIf _l < pensize_a - 2 Then
+                    m_x_offset = tick_x + Int(dist_a / 2) - Int(_l / 2)
+                ElseIf _l < dist_a - 2 Then
                     g.DrawLine(pen_d, tick_x - 15, rect_top - 20, rect_right - dRA_Pix - 1 + 15, rect_top - 20)
                     g.DrawImage(PicArrowRight, tick_x - 9, rect_top - 23, 9, 7)
                     g.DrawImage(PicArrowLeft, rect_right - dRA_Pix + 1, rect_top - 23, 9, 7)
-                    m_y_offset = tick_x + Int(pensize_a / 2) - Int(_l / 2)
+                    m_x_offset = tick_x + Int(dist_a / 2) - Int(_l / 2)
 
                 Else
                     g.DrawImage(PicArrowRight, tick_x - 9, rect_top - 23, 9, 7)
@@ -712,16 +711,16 @@ Partial Public Class frm_sytedex_main
 
                     ' If one spacing is under half the inner width, the label goes left of the
                     ' chain; otherwise it goes right of the margin line.
-                    If pensize_a < CInt((rect_width - dRA_Pix - dRA_Pix) / 2) Then
+                    If dist_a < CInt((rect_width - dRA_Pix - dRA_Pix) / 2) Then
                         g.DrawLine(pen_d, tick_x - 15 - _l, rect_top - 20, rect_right - dRA_Pix - 1 + 15, rect_top - 20)
-                        m_y_offset = tick_x - 15 - _l
+                        m_x_offset = tick_x - 15 - _l
                     Else
                         g.DrawLine(pen_d, tick_x - 15, rect_top - 20, rect_right - dRA_Pix - 1 + 15 + _l, rect_top - 20)
-                        m_y_offset = rect_right - dRA_Pix + 15
+                        m_x_offset = rect_right - dRA_Pix + 15
                     End If
                 End If
 
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_top - 35)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, rect_top - 35)
 
                 'Rechte vertikale Maßkette
                 'gestr. L.
@@ -734,29 +733,29 @@ Partial Public Class frm_sytedex_main
                     g.DrawLine(pen_d, rect_right + 52, rect_top - 1, rect_right + 52, rect_bottom) 'Mittige Maßlinie
                     g.DrawImage(PicArrowUp, rect_right + 49, rect_top, 7, 9)
                     g.DrawImage(PicArrowDown, rect_right + 49, rect_bottom - 9, 7, 9)
-                    ' In the rotated frame m_y_offset is the x argument and m_x_offset the y
+                    ' In the rotated frame m_x_offset is the x argument and m_y_offset the y
                     ' argument. Width − rect_right − 55 puts the label at screen x rect_right
                     ' + 55. After the turn, vertical text runs upward from its anchor, so
                     ' adding half the label length centres it on the chain. Example:
                     ' rect_bottom 300, rect_height 200 and label "1000" (_l 28) give screen y
                     ' 300 − 100 + 14 = 214, and the text rises to 186.
-                    m_y_offset = PictureBox_Result_GFX.Width - rect_right - 55
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + CInt(rect_height / 2) - CInt(_l / 2)
+                    m_x_offset = PictureBox_Result_GFX.Width - rect_right - 55
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + CInt(rect_height / 2) - CInt(_l / 2)
                 Else
                     g.DrawLine(pen_d, rect_right + 52, rect_top - 15 - _l, rect_right + 52, rect_bottom + 15)
                     g.DrawImage(PicArrowUp, rect_right + 49, rect_bottom + 1, 7, 9)
                     g.DrawImage(PicArrowDown, rect_right + 49, rect_top - 10, 7, 9)
-                    m_y_offset = PictureBox_Result_GFX.Width - rect_right - 55
+                    m_x_offset = PictureBox_Result_GFX.Width - rect_right - 55
                     ' A label too long for the height goes above the top extension line,
                     ' starting at screen y rect_top − 12 and reading upward.
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + rect_height + 12
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + rect_height + 12
                 End If
 
                 ' Vertical labels are queued with their rotated-frame offsets and drawn
                 ' together after the transform at the end of the branch.
                 arr_s1(0) = s
-                arr_x_offset(0) = m_y_offset
-                arr_y_offset(0) = m_x_offset
+                arr_x_offset(0) = m_x_offset
+                arr_y_offset(0) = m_y_offset
 
                 If x_dRA = 0 Then
                 Else
@@ -765,53 +764,53 @@ Partial Public Class frm_sytedex_main
                     s = x_dRA.ToString
                     _l = Len(s) * 7
                     ' Puts the label at screen x rect_right + 35 in the rotated frame.
-                    m_y_offset = PictureBox_Result_GFX.Width - rect_right - 35
+                    m_x_offset = PictureBox_Result_GFX.Width - rect_right - 35
                     If _l < (dRA_Pix - 20) Then
                         g.DrawLine(pen_d, rect_right + 32, rect_bottom - dRA_Pix - 1, rect_right + 32, rect_bottom) 'Mit.ML.
                         g.DrawImage(PicArrowUp, rect_right + 29, rect_bottom - dRA_Pix, 7, 9)
                         g.DrawImage(PicArrowDown, rect_right + 29, rect_bottom - 9, 7, 9)
-                        m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + CInt(dRA_Pix / 2) - CInt(_l / 2)
+                        m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + CInt(dRA_Pix / 2) - CInt(_l / 2)
                     ElseIf _l < dRA_Pix - 2 Then
                         g.DrawLine(pen_d, rect_right + 32, rect_bottom - dRA_Pix - 15, rect_right + 32, rect_bottom + 15)
                         g.DrawImage(PicArrowUp, rect_right + 29, rect_bottom + 1, 7, 9)
                         g.DrawImage(PicArrowDown, rect_right + 29, rect_bottom - dRA_Pix - 10, 7, 9)
-                        m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + CInt(dRA_Pix / 2) - CInt(_l / 2)
+                        m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + CInt(dRA_Pix / 2) - CInt(_l / 2)
                     Else
                         g.DrawLine(pen_d, rect_right + 32, rect_bottom - dRA_Pix - 15 - _l, rect_right + 32, rect_bottom + 15)
                         g.DrawImage(PicArrowUp, rect_right + 29, rect_bottom + 1, 7, 9)
                         g.DrawImage(PicArrowDown, rect_right + 29, rect_bottom - dRA_Pix - 10, 7, 9)
-                        m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + 15
+                        m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + 15
                     End If
 
                     arr_s1(1) = s
-                    arr_x_offset(1) = m_y_offset
-                    arr_y_offset(1) = m_x_offset
+                    arr_x_offset(1) = m_x_offset
+                    arr_y_offset(1) = m_y_offset
 
                     'Maß Aro/Arw untere Höhe
                     g.DrawLine(pen_d, rect_right - dRA_Pix + 6, rect_top + dRA_Pix, rect_right + 35, rect_top + dRA_Pix)
                     s = x_dRA.ToString
                     _l = Len(s) * 7
-                    m_y_offset = PictureBox_Result_GFX.Width - rect_right - 35
+                    m_x_offset = PictureBox_Result_GFX.Width - rect_right - 35
                     If _l < (dRA_Pix - 20) Then
                         g.DrawLine(pen_d, rect_right + 32, rect_top, rect_right + 32, rect_top + dRA_Pix)
                         g.DrawImage(PicArrowUp, rect_right + 29, rect_top, 7, 9)
                         g.DrawImage(PicArrowDown, rect_right + 29, rect_top + dRA_Pix - 9, 7, 9)
-                        m_x_offset = PictureBox_Result_GFX.Height - rect_top - CInt(dRA_Pix / 2) - CInt(_l / 2)
+                        m_y_offset = PictureBox_Result_GFX.Height - rect_top - CInt(dRA_Pix / 2) - CInt(_l / 2)
                     ElseIf _l < dRA_Pix - 2 Then
                         g.DrawLine(pen_d, rect_right + 32, rect_top - 15, rect_right + 32, rect_top + dRA_Pix + 15)
                         g.DrawImage(PicArrowUp, rect_right + 29, rect_top + dRA_Pix + 1, 7, 9)
                         g.DrawImage(PicArrowDown, rect_right + 29, rect_top - 10, 7, 9)
-                        m_x_offset = PictureBox_Result_GFX.Height - rect_top - CInt(dRA_Pix / 2) - CInt(_l / 2)
+                        m_y_offset = PictureBox_Result_GFX.Height - rect_top - CInt(dRA_Pix / 2) - CInt(_l / 2)
                     Else
                         g.DrawLine(pen_d, rect_right + 32, rect_top - 15 - _l, rect_right + 32, rect_top + dRA_Pix + 15)
                         g.DrawImage(PicArrowUp, rect_right + 29, rect_top + dRA_Pix + 1, 7, 9)
                         g.DrawImage(PicArrowDown, rect_right + 29, rect_top - 10, 7, 9)
-                        m_x_offset = PictureBox_Result_GFX.Height - rect_top + 15
+                        m_y_offset = PictureBox_Result_GFX.Height - rect_top + 15
                     End If
 
                     arr_s1(2) = s
-                    arr_x_offset(2) = m_y_offset
-                    arr_y_offset(2) = m_x_offset
+                    arr_x_offset(2) = m_x_offset
+                    arr_y_offset(2) = m_y_offset
                 End If
 
                 'Vertikale Maßkette links untere
@@ -826,65 +825,65 @@ Partial Public Class frm_sytedex_main
                 s = x_iN2.ToString + " x " + x_dT.ToString + " = " + x_dProdukt2.ToString
                 _l = Len(s) * 7
                 ' Puts the label at screen x rect_left − 38 in the rotated frame.
-                m_y_offset = PictureBox_Result_GFX.Width - rect_left + 38
+                m_x_offset = PictureBox_Result_GFX.Width - rect_left + 38
 
                 If _l < (dd_l - 20) Then
                     g.DrawLine(pen_d, rect_left - 40, rect_top + dRA_Pix, rect_left - 40, rect_bottom - dRA_Pix - 1)
                     g.DrawImage(PicArrowUp, rect_left - 43, rect_top + dRA_Pix + 1, 7, 9)
                     g.DrawImage(PicArrowDown, rect_left - 43, rect_bottom - dRA_Pix - 10, 7, 9)
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + CInt(dd_l / 2) - CInt(_l / 2)
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + CInt(dd_l / 2) - CInt(_l / 2)
                 ElseIf _l < (dd_l - 2) Then
                     g.DrawLine(pen_d, rect_left - 40, rect_top + dRA_Pix - 15, rect_left - 40, rect_bottom - dRA_Pix + 15)
                     g.DrawImage(PicArrowUp, rect_left - 43, rect_bottom - dRA_Pix + 1, 7, 9)
                     g.DrawImage(PicArrowDown, rect_left - 43, rect_top + dRA_Pix - 10, 7, 9)
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + CInt(dd_l / 2) - CInt(_l / 2)
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + CInt(dd_l / 2) - CInt(_l / 2)
                 Else
                     g.DrawLine(pen_d, rect_left - 40, rect_top + dRA_Pix - 15 - _l, rect_left - 40, rect_bottom - dRA_Pix + 15)
                     g.DrawImage(PicArrowUp, rect_left - 43, rect_bottom - dRA_Pix + 1, 7, 9)
                     g.DrawImage(PicArrowDown, rect_left - 43, rect_top + dRA_Pix - 10, 7, 9)
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + dd_l + 15
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + dd_l + 15
                 End If
 
                 arr_s1(3) = s
-                arr_x_offset(3) = m_y_offset
-                arr_y_offset(3) = m_x_offset
+                arr_x_offset(3) = m_x_offset
+                arr_y_offset(3) = m_y_offset
 
                 'Vertikale Maßkette links oberste
-                pensize_a = Convert.ToInt32(x_dT * faktor)
+                dist_a = Convert.ToInt32(x_dT * faktor)
                 ' tick_y ends the first spacing below the top margin line. With a single
                 ' spacing it is the bottom margin line instead.
-                tick_y = _x_offset + pensize_a
+                tick_y = _y_offset + dist_a
                 If x_iN2 = 1 Then
                     tick_y = rect_bottom - dRA_Pix - 1
                 End If
                 g.DrawLine(pen_d, rect_left - 23, tick_y, rect_left + dRA_Pix - 6, tick_y)
                 s = x_dT.ToString
                 _l = Len(s) * 7
-                m_y_offset = PictureBox_Result_GFX.Width - rect_left + 18
+                m_x_offset = PictureBox_Result_GFX.Width - rect_left + 18
 
-                If _l < (pensize_a - 20) Then
+                If _l < (dist_a - 20) Then
                     g.DrawLine(pen_d, rect_left - 20, rect_top + dRA_Pix, rect_left - 20, tick_y)
                     g.DrawImage(PicArrowUp, rect_left - 23, rect_top + dRA_Pix + 1, 7, 9)
                     g.DrawImage(PicArrowDown, rect_left - 23, tick_y - 10, 7, 9)
                     ' This resolves to screen y rect_top + dRA_Pix + 1, plus half the spacing,
                     ' plus half the label, which centres the label on the first spacing.
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + dd_l - pensize_a + CInt(pensize_a / 2) - CInt(_l / 2)
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + dd_l - dist_a + CInt(dist_a / 2) - CInt(_l / 2)
 
-                ElseIf _l < (pensize_a - 2) Then
+                ElseIf _l < (dist_a - 2) Then
                     g.DrawLine(pen_d, rect_left - 20, rect_top + dRA_Pix - 15, rect_left - 20, tick_y + 15)
                     g.DrawImage(PicArrowUp, rect_left - 23, tick_y + 1, 7, 9)
                     g.DrawImage(PicArrowDown, rect_left - 23, rect_top + dRA_Pix - 10, 7, 9)
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + dd_l - pensize_a + CInt(pensize_a / 2) - CInt(_l / 2)
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + dd_l - dist_a + CInt(dist_a / 2) - CInt(_l / 2)
                 Else
-                    g.DrawLine(pen_d, rect_left - 20, rect_top + dRA_Pix - 15 - _l, rect_left - 20, rect_top + dRA_Pix + pensize_a + 15)
+                    g.DrawLine(pen_d, rect_left - 20, rect_top + dRA_Pix - 15 - _l, rect_left - 20, rect_top + dRA_Pix + dist_a + 15)
                     g.DrawImage(PicArrowUp, rect_left - 23, tick_y + 1, 7, 9)
                     g.DrawImage(PicArrowDown, rect_left - 23, rect_top + dRA_Pix - 10, 7, 9)
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + dd_l + 15
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + dd_l + 15
                 End If
 
                 arr_s1(4) = s
-                arr_x_offset(4) = m_y_offset
-                arr_y_offset(4) = m_x_offset
+                arr_x_offset(4) = m_x_offset
+                arr_y_offset(4) = m_y_offset
 
                 'Schrift drehen
                 g.TranslateTransform(CSng(PictureBox_Result_GFX.Width), CSng(PictureBox_Result_GFX.Height))
@@ -910,9 +909,9 @@ Partial Public Class frm_sytedex_main
                 'ARO oder ARW zeichnen
                 dRA_Pix = Convert.ToInt32(x_dRA * faktor)
 
-                pensize_a = 1
+                dist_a = 1
                 If x_iN1 > 0 Then
-                    pensize_a = (rect_width - dRA_Pix - dRA_Pix) / x_iN1 * faktor
+                    dist_a = (rect_width - dRA_Pix - dRA_Pix) / x_iN1 * faktor
                 End If
 
                 iOL_Pix = 1
@@ -928,8 +927,8 @@ Partial Public Class frm_sytedex_main
                     g.DrawLine(pen_f, rect_left + dRA_Pix, rect_top + dRA_Pix, rect_left + dRA_Pix, rect_bottom - dRA_Pix)
                     g.DrawLine(pen_f, rect_right - dRA_Pix - 1, rect_top + dRA_Pix, rect_right - dRA_Pix - 1, rect_bottom - dRA_Pix)
 
-                    _y_offset = rect_left + dRA_Pix
-                    _x_offset = rect_top + dRA_Pix
+                    _x_offset = rect_left + dRA_Pix
+                    _y_offset = rect_top + dRA_Pix
 
                     ' Piece size and gap are rounded separately, and iOLZR_Pix is one piece
                     ' plus one gap.
@@ -939,19 +938,19 @@ Partial Public Class frm_sytedex_main
 
                     ' Marks start 1 px inside the top and left margin lines and end 2 px
                     ' inside the bottom and right ones.
-                    mark_top = _x_offset + 1
+                    mark_top = _y_offset + 1
                     mark_bottom = rect_bottom - dRA_Pix - 3
-                    mark_left = _y_offset + 1
+                    mark_left = _x_offset + 1
                     mark_right = rect_right - dRA_Pix - 3
 
                     ' The scale by 100 cancels out. Each step still adds the remaining pixels
                     ' divided by the remaining steps.
                     dScale = 100
-                    Lx(1) = _y_offset + 1
+                    Lx(1) = _x_offset + 1
                     ' The last mark starts one piece width plus 2 px before the right margin
                     ' line, so the final piece ends just inside it.
                     Lx(x_iN1) = rect_right - dRA_Pix - iOL_Pix - 2
-                    Ly(1) = _x_offset + 1
+                    Ly(1) = _y_offset + 1
                     Ly(x_iN2) = rect_bottom - dRA_Pix - iOL_Pix - 2
 
                     som1 = (Lx(x_iN1) - Lx(1)) * dScale
@@ -993,24 +992,24 @@ Partial Public Class frm_sytedex_main
                         g.DrawRectangle(pen_c, mark_right, CSng(Ly(i)), 1, iOL_Pix)
                     Next
                 Else
-                    _y_offset = rect_left + dRA_Pix
-                    _x_offset = rect_top + dRA_Pix
+                    _x_offset = rect_left + dRA_Pix
+                    _y_offset = rect_top + dRA_Pix
 
                     iOL_Pix = Convert.ToInt32(x_dOL * faktor)
                     iZR_Pix = Convert.ToInt32(x_dZR * faktor)
                     iOLZR_Pix = iOL_Pix + iZR_Pix
 
-                    mark_top = _x_offset + 1
+                    mark_top = _y_offset + 1
                     mark_bottom = rect_bottom - dRA_Pix - iOL_Pix - 2
-                    mark_left = _y_offset + 1
+                    mark_left = _x_offset + 1
                     mark_right = rect_right - dRA_Pix - iOL_Pix - 2
 
                     dScale = 100
-                    Lx(1) = _y_offset + 1
+                    Lx(1) = _x_offset + 1
                     ' Same end rule as mode 4: the last square ends 2 px inside the right and
                     ' bottom margin lines.
                     Lx(x_iN1) = rect_right - dRA_Pix - iOL_Pix - 2
-                    Ly(1) = _x_offset + 1
+                    Ly(1) = _y_offset + 1
                     Ly(x_iN2) = rect_bottom - dRA_Pix - iOL_Pix - 2
 
                     som1 = (Lx(x_iN1) - Lx(1)) * dScale
@@ -1062,15 +1061,15 @@ Partial Public Class frm_sytedex_main
                     g.DrawLine(pen_d, rect_left - 1, rect_bottom + 50, rect_right, rect_bottom + 50) 'Mittige Maßlinie
                     g.DrawImage(PicArrowLeft, rect_left, rect_bottom + 47, 9, 7)
                     g.DrawImage(PicArrowRight, rect_right - 9, rect_bottom + 47, 9, 7)
-                    m_y_offset = CInt(rect_left + rect_width / 2) - CInt(_l / 2)
+                    m_x_offset = CInt(rect_left + rect_width / 2) - CInt(_l / 2)
                 Else
                     g.DrawLine(pen_d, rect_left - 1 - 15, rect_bottom + 50, rect_right + 15 + _l, rect_bottom + 50) 'Mittige Maßlinie
                     g.DrawImage(PicArrowLeft, rect_right + 1, rect_bottom + 47, 9, 7)
                     g.DrawImage(PicArrowRight, rect_left - 1 - 9, rect_bottom + 47, 9, 7)
-                    m_y_offset = rect_right + 15
+                    m_x_offset = rect_right + 15
                 End If
 
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_bottom + 35)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, rect_bottom + 35)
 
                 If x_dRA = 0 Then
                 Else
@@ -1082,19 +1081,19 @@ Partial Public Class frm_sytedex_main
                         g.DrawLine(pen_d, rect_left, rect_bottom + 30, rect_left + dRA_Pix, rect_bottom + 30)
                         g.DrawImage(PicArrowRight, rect_left + dRA_Pix - 9, rect_bottom + 27, 9, 7)
                         g.DrawImage(PicArrowLeft, rect_left, rect_bottom + 27, 9, 7)
-                        m_y_offset = rect_left + Int(dRA_Pix / 2) - Int(_l / 2)
+                        m_x_offset = rect_left + Int(dRA_Pix / 2) - Int(_l / 2)
                     ElseIf _l < dRA_Pix - 2 Then
                         g.DrawLine(pen_d, rect_left - 15, rect_bottom + 30, rect_left + dRA_Pix + 15, rect_bottom + 30)
                         g.DrawImage(PicArrowRight, rect_left - 10, rect_bottom + 27, 9, 7)
                         g.DrawImage(PicArrowLeft, rect_left + dRA_Pix + 1, rect_bottom + 27, 9, 7)
-                        m_y_offset = rect_left + Int(dRA_Pix / 2) - Int(_l / 2)
+                        m_x_offset = rect_left + Int(dRA_Pix / 2) - Int(_l / 2)
                     Else
                         g.DrawLine(pen_d, rect_left - 15 - _l, rect_bottom + 30, rect_left + dRA_Pix + 15, rect_bottom + 30)
                         g.DrawImage(PicArrowRight, rect_left - 10, rect_bottom + 27, 9, 7)
                         g.DrawImage(PicArrowLeft, rect_left + dRA_Pix + 1, rect_bottom + 27, 9, 7)
-                        m_y_offset = rect_left - 15 - _l
+                        m_x_offset = rect_left - 15 - _l
                     End If
-                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_bottom + 15)
+                    g.DrawString(s, font_label, Brushes.Blue, m_x_offset, rect_bottom + 15)
 
                     'Maß Aro/Arw rechts
                     g.DrawLine(pen_d, rect_right - dRA_Pix - 1, rect_bottom - dRA_Pix + 1, rect_right - dRA_Pix - 1, rect_bottom + 35)
@@ -1104,19 +1103,19 @@ Partial Public Class frm_sytedex_main
                         g.DrawLine(pen_d, rect_right, rect_bottom + 30, rect_right - dRA_Pix - 1, rect_bottom + 30)
                         g.DrawImage(PicArrowRight, rect_right - 9, rect_bottom + 27, 9, 7)
                         g.DrawImage(PicArrowLeft, rect_right - dRA_Pix, rect_bottom + 27, 9, 7)
-                        m_y_offset = rect_right - Int(dRA_Pix / 2) - Int(_l / 2)
+                        m_x_offset = rect_right - Int(dRA_Pix / 2) - Int(_l / 2)
                     ElseIf _l < dRA_Pix - 2 Then
                         g.DrawLine(pen_d, rect_right - dRA_Pix - 15, rect_bottom + 30, rect_right + 15, rect_bottom + 30)
                         g.DrawImage(PicArrowRight, rect_right - dRA_Pix - 10, rect_bottom + 27, 9, 7)
                         g.DrawImage(PicArrowLeft, rect_right + 1, rect_bottom + 27, 9, 7)
-                        m_y_offset = rect_right - Int(dRA_Pix / 2) - Int(_l / 2)
+                        m_x_offset = rect_right - Int(dRA_Pix / 2) - Int(_l / 2)
                     Else
                         g.DrawLine(pen_d, rect_right - dRA_Pix - 15, rect_bottom + 30, rect_right + _l + 15, rect_bottom + 30)
                         g.DrawImage(PicArrowRight, rect_right - dRA_Pix - 10, rect_bottom + 27, 9, 7)
                         g.DrawImage(PicArrowLeft, rect_right + 1, rect_bottom + 27, 9, 7)
-                        m_y_offset = rect_right + 15
+                        m_x_offset = rect_right + 15
                     End If
-                    g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_bottom + 15)
+                    g.DrawString(s, font_label, Brushes.Blue, m_x_offset, rect_bottom + 15)
                 End If
 
                 'Maß b Dir.-Q
@@ -1128,20 +1127,20 @@ Partial Public Class frm_sytedex_main
                     g.DrawLine(pen_d, rect_left + dRA_Pix, rect_top - 40, rect_left + dRA_Pix + iOL_Pix + 2, rect_top - 40)
                     g.DrawImage(PicArrowLeft, rect_left + dRA_Pix + 1, rect_top - 43, 9, 7)
                     g.DrawImage(PicArrowRight, rect_left + dRA_Pix + iOL_Pix + 2 - 10, rect_top - 43, 9, 7)
-                    m_y_offset = rect_left + dRA_Pix + Int(iOL_Pix / 2) - Int(_l / 2)
+                    m_x_offset = rect_left + dRA_Pix + Int(iOL_Pix / 2) - Int(_l / 2)
                 ElseIf _l < (iOL_Pix - 2) Then
                     g.DrawLine(pen_d, rect_left + dRA_Pix - 15, rect_top - 40, rect_left + dRA_Pix + iOL_Pix + 2 + 15, rect_top - 40)
                     g.DrawImage(PicArrowRight, rect_left + dRA_Pix - 9, rect_top - 43, 9, 7)
                     g.DrawImage(PicArrowLeft, rect_left + dRA_Pix + iOL_Pix + 3, rect_top - 43, 9, 7)
-                    m_y_offset = rect_left + dRA_Pix + Int(iOL_Pix / 2) - Int(_l / 2)
+                    m_x_offset = rect_left + dRA_Pix + Int(iOL_Pix / 2) - Int(_l / 2)
                 Else
                     g.DrawLine(pen_d, rect_left + dRA_Pix - 15, rect_top - 40, rect_left + dRA_Pix + iOL_Pix + 2 + 15 + _l, rect_top - 40)
                     g.DrawImage(PicArrowRight, rect_left + dRA_Pix - 9, rect_top - 43, 9, 7)
                     g.DrawImage(PicArrowLeft, rect_left + dRA_Pix + iOL_Pix + 3, rect_top - 43, 9, 7)
-                    m_y_offset = rect_left + dRA_Pix + iOL_Pix + 15
+                    m_x_offset = rect_left + dRA_Pix + iOL_Pix + 15
                 End If
 
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_top - 55)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, rect_top - 55)
 
                 'Maß c Dir.-Q
                 g.DrawLine(pen_d, Lx(2) - 1, rect_top + dRA_Pix - 2, Lx(2) - 1, rect_top - 25)
@@ -1153,20 +1152,20 @@ Partial Public Class frm_sytedex_main
                     g.DrawLine(pen_d, rect_left + dRA_Pix + 2 + iOL_Pix, rect_top - 20, Lx(2) - 1, rect_top - 20)
                     g.DrawImage(PicArrowLeft, rect_left + dRA_Pix + 2 + iOL_Pix + 1, rect_top - 23, 9, 7)
                     g.DrawImage(PicArrowRight, Lx(2) - 10, rect_top - 23, 9, 7)
-                    m_y_offset = rect_left + dRA_Pix + iOL_Pix + Int(iZR_Pix / 2) - Int(_l / 2)
+                    m_x_offset = rect_left + dRA_Pix + iOL_Pix + Int(iZR_Pix / 2) - Int(_l / 2)
                 ElseIf _l < (iZR_Pix - 2) Then
                     g.DrawLine(pen_d, rect_left + dRA_Pix + 2 + iOL_Pix - 15, rect_top - 20, Lx(2) + 14, rect_top - 20)
                     g.DrawImage(PicArrowRight, rect_left + dRA_Pix + 2 + iOL_Pix - 9, rect_top - 23, 9, 7)
                     g.DrawImage(PicArrowLeft, Lx(2), rect_top - 23, 9, 7)
-                    m_y_offset = rect_left + dRA_Pix + iOL_Pix + Int(iZR_Pix / 2) - Int(_l / 2)
+                    m_x_offset = rect_left + dRA_Pix + iOL_Pix + Int(iZR_Pix / 2) - Int(_l / 2)
                 Else
                     g.DrawLine(pen_d, rect_left + dRA_Pix + 2 + iOL_Pix - 15, rect_top - 20, Lx(2) + 14 + _l, rect_top - 20)
                     g.DrawImage(PicArrowRight, rect_left + dRA_Pix + 2 + iOL_Pix - 9, rect_top - 23, 9, 7)
                     g.DrawImage(PicArrowLeft, Lx(2), rect_top - 23, 9, 7)
-                    m_y_offset = rect_left + dRA_Pix + iOLZR_Pix + 15
+                    m_x_offset = rect_left + dRA_Pix + iOLZR_Pix + 15
                 End If
 
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, rect_top - 35)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, rect_top - 35)
 
                 'Rechte vertikale Maßkette
                 'gestr. L.
@@ -1179,19 +1178,19 @@ Partial Public Class frm_sytedex_main
                     g.DrawLine(pen_d, rect_right + 52, rect_top - 1, rect_right + 52, rect_bottom) 'Mittige Maßlinie
                     g.DrawImage(PicArrowUp, rect_right + 49, rect_top, 7, 9)
                     g.DrawImage(PicArrowDown, rect_right + 49, rect_bottom - 9, 7, 9)
-                    m_y_offset = PictureBox_Result_GFX.Width - rect_right - 55
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + CInt(rect_height / 2) - CInt(_l / 2)
+                    m_x_offset = PictureBox_Result_GFX.Width - rect_right - 55
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + CInt(rect_height / 2) - CInt(_l / 2)
                 Else
                     g.DrawLine(pen_d, rect_right + 52, rect_top - 15 - _l, rect_right + 52, rect_bottom + 15)
                     g.DrawImage(PicArrowUp, rect_right + 49, rect_bottom + 1, 7, 9)
                     g.DrawImage(PicArrowDown, rect_right + 49, rect_top - 10, 7, 9)
-                    m_y_offset = PictureBox_Result_GFX.Width - rect_right - 55
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + rect_height + 12
+                    m_x_offset = PictureBox_Result_GFX.Width - rect_right - 55
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + rect_height + 12
                 End If
 
                 arr_s1(0) = s
-                arr_x_offset(0) = m_y_offset
-                arr_y_offset(0) = m_x_offset
+                arr_x_offset(0) = m_x_offset
+                arr_y_offset(0) = m_y_offset
 
                 If x_dRA = 0 Then
                 Else
@@ -1200,54 +1199,54 @@ Partial Public Class frm_sytedex_main
                     s = x_dRA.ToString
                     _l = Len(s) * 7
 
-                    m_y_offset = PictureBox_Result_GFX.Width - rect_right - 35
+                    m_x_offset = PictureBox_Result_GFX.Width - rect_right - 35
                     If _l < (dRA_Pix - 20) Then
                         g.DrawLine(pen_d, rect_right + 32, rect_bottom - dRA_Pix - 1, rect_right + 32, rect_bottom) 'Mit.ML.
                         g.DrawImage(PicArrowUp, rect_right + 29, rect_bottom - dRA_Pix, 7, 9)
                         g.DrawImage(PicArrowDown, rect_right + 29, rect_bottom - 9, 7, 9)
-                        m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + CInt(dRA_Pix / 2) - CInt(_l / 2)
+                        m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + CInt(dRA_Pix / 2) - CInt(_l / 2)
 
                     ElseIf _l < dRA_Pix - 2 Then
                         g.DrawLine(pen_d, rect_right + 32, rect_bottom - dRA_Pix - 15, rect_right + 32, rect_bottom + 15)
                         g.DrawImage(PicArrowUp, rect_right + 29, rect_bottom + 1, 7, 9)
                         g.DrawImage(PicArrowDown, rect_right + 29, rect_bottom - dRA_Pix - 10, 7, 9)
-                        m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + CInt(dRA_Pix / 2) - CInt(_l / 2)
+                        m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + CInt(dRA_Pix / 2) - CInt(_l / 2)
                     Else
                         g.DrawLine(pen_d, rect_right + 32, rect_bottom - dRA_Pix - 15 - _l, rect_right + 32, rect_bottom + 15)
                         g.DrawImage(PicArrowUp, rect_right + 29, rect_bottom + 1, 7, 9)
                         g.DrawImage(PicArrowDown, rect_right + 29, rect_bottom - dRA_Pix - 10, 7, 9)
-                        m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + 15
+                        m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + 15
                     End If
 
                     arr_s1(1) = s
-                    arr_x_offset(1) = m_y_offset
-                    arr_y_offset(1) = m_x_offset
+                    arr_x_offset(1) = m_x_offset
+                    arr_y_offset(1) = m_y_offset
 
                     'Maß Aro/Arw untere Höhe
                     g.DrawLine(pen_d, rect_right - dRA_Pix + 1, rect_top + dRA_Pix, rect_right + 35, rect_top + dRA_Pix)
                     s = x_dRA.ToString
                     _l = Len(s) * 7
 
-                    m_y_offset = PictureBox_Result_GFX.Width - rect_right - 35
+                    m_x_offset = PictureBox_Result_GFX.Width - rect_right - 35
                     If _l < (dRA_Pix - 20) Then
                         g.DrawLine(pen_d, rect_right + 32, rect_top, rect_right + 32, rect_top + dRA_Pix)
                         g.DrawImage(PicArrowUp, rect_right + 29, rect_top, 7, 9)
                         g.DrawImage(PicArrowDown, rect_right + 29, rect_top + dRA_Pix - 9, 7, 9)
-                        m_x_offset = PictureBox_Result_GFX.Height - rect_top - CInt(dRA_Pix / 2) - CInt(_l / 2)
+                        m_y_offset = PictureBox_Result_GFX.Height - rect_top - CInt(dRA_Pix / 2) - CInt(_l / 2)
                     ElseIf _l < dRA_Pix - 2 Then
                         g.DrawLine(pen_d, rect_right + 32, rect_top - 15, rect_right + 32, rect_top + dRA_Pix + 15)
                         g.DrawImage(PicArrowUp, rect_right + 29, rect_top + dRA_Pix + 1, 7, 9)
                         g.DrawImage(PicArrowDown, rect_right + 29, rect_top - 10, 7, 9)
-                        m_x_offset = PictureBox_Result_GFX.Height - rect_top - CInt(dRA_Pix / 2) - CInt(_l / 2)
+                        m_y_offset = PictureBox_Result_GFX.Height - rect_top - CInt(dRA_Pix / 2) - CInt(_l / 2)
                     Else
                         g.DrawLine(pen_d, rect_right + 32, rect_top - 15 - _l, rect_right + 32, rect_top + dRA_Pix + 15)
                         g.DrawImage(PicArrowUp, rect_right + 29, rect_top + dRA_Pix + 1, 7, 9)
                         g.DrawImage(PicArrowDown, rect_right + 29, rect_top - 10, 7, 9)
-                        m_x_offset = PictureBox_Result_GFX.Height - rect_top + 15
+                        m_y_offset = PictureBox_Result_GFX.Height - rect_top + 15
                     End If
                     arr_s1(2) = s
-                    arr_x_offset(2) = m_y_offset
-                    arr_y_offset(2) = m_x_offset
+                    arr_x_offset(2) = m_x_offset
+                    arr_y_offset(2) = m_y_offset
                 End If
 
                 'Vertikale Maßkette links untere
@@ -1258,60 +1257,60 @@ Partial Public Class frm_sytedex_main
 
                 s = x_dOL.ToString
                 _l = Len(s) * 7
-                m_y_offset = PictureBox_Result_GFX.Width - rect_left + 38
+                m_x_offset = PictureBox_Result_GFX.Width - rect_left + 38
 
                 If _l < (iOL_Pix - 20) Then
                     g.DrawLine(pen_d, rect_left - 40, rect_bottom - dRA_Pix - iOL_Pix - 2, rect_left - 40, rect_bottom - dRA_Pix - 1)
                     g.DrawImage(PicArrowUp, rect_left - 43, rect_bottom - dRA_Pix - iOL_Pix - 1, 7, 9)
                     g.DrawImage(PicArrowDown, rect_left - 43, rect_bottom - dRA_Pix - 10, 7, 9)
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + CInt(iOL_Pix / 2) - CInt(_l / 2)
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + CInt(iOL_Pix / 2) - CInt(_l / 2)
                 ElseIf _l < (iOL_Pix - 2) Then
                     g.DrawLine(pen_d, rect_left - 40, rect_bottom - dRA_Pix - iOL_Pix - 2 - 15, rect_left - 40, rect_bottom - dRA_Pix - 1 + 15)
                     g.DrawImage(PicArrowUp, rect_left - 43, rect_bottom - dRA_Pix, 7, 9)
                     g.DrawImage(PicArrowDown, rect_left - 43, rect_bottom - dRA_Pix - iOL_Pix - 12, 7, 9)
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + CInt(iOL_Pix / 2) - CInt(_l / 2)
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + CInt(iOL_Pix / 2) - CInt(_l / 2)
                 Else
                     g.DrawLine(pen_d, rect_left - 40, rect_bottom - dRA_Pix - iOL_Pix - 2 - 15 - _l, rect_left - 40, rect_bottom - dRA_Pix - 1 + 15)
                     g.DrawImage(PicArrowUp, rect_left - 43, rect_bottom - dRA_Pix, 7, 9)
                     g.DrawImage(PicArrowDown, rect_left - 43, rect_bottom - dRA_Pix - iOL_Pix - 12, 7, 9)
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + iOL_Pix + 15
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + iOL_Pix + 15
                 End If
 
                 arr_s1(3) = s
-                arr_x_offset(3) = m_y_offset
-                arr_y_offset(3) = m_x_offset
+                arr_x_offset(3) = m_x_offset
+                arr_y_offset(3) = m_y_offset
 
                 'Vertikale Maßkette Breite(links)
-                pensize_a = iOLZR_Pix * (x_iN2 - 2)
+                dist_a = iOLZR_Pix * (x_iN2 - 2)
                 ' Ly(x_iN2 − 1) + iOL_Pix + 1 is the lower edge of the second-to-last piece,
                 ' so this chain measures the gap above the last piece. x_iN2 must be at least
                 ' 2.
                 g.DrawLine(pen_d, rect_left - 23, Ly(x_iN2 - 1) + iOL_Pix + 1, rect_left + dRA_Pix - 2, Ly(x_iN2 - 1) + iOL_Pix + 1)
                 s = x_dZR.ToString
                 _l = Len(s) * 7
-                m_y_offset = PictureBox_Result_GFX.Width - rect_left + 18
+                m_x_offset = PictureBox_Result_GFX.Width - rect_left + 18
 
                 If _l < iZR_Pix - 20 Then
                     g.DrawLine(pen_d, rect_left - 20, Ly(x_iN2 - 1) + iOL_Pix + 1, rect_left - 20, rect_bottom - dRA_Pix - iOL_Pix - 3)
                     g.DrawImage(PicArrowUp, rect_left - 23, Ly(x_iN2 - 1) + iOL_Pix + 2, 7, 9)
                     g.DrawImage(PicArrowDown, rect_left - 23, rect_bottom - dRA_Pix - iOL_Pix - 12, 7, 9)
                     ' Centres the label on the gap above the last piece, in the rotated frame.
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + iOL_Pix + CInt(iZR_Pix / 2) - CInt(_l / 2)
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + iOL_Pix + CInt(iZR_Pix / 2) - CInt(_l / 2)
                 ElseIf _l < iZR_Pix - 8 Then
                     g.DrawLine(pen_d, rect_left - 20, Ly(x_iN2 - 1) + iOL_Pix + 1 - 15, rect_left - 20, rect_bottom - dRA_Pix - iOL_Pix - 3 + 15)
                     g.DrawImage(PicArrowDown, rect_left - 23, Ly(x_iN2 - 1) + iOL_Pix - 8, 7, 9)
                     g.DrawImage(PicArrowUp, rect_left - 23, rect_bottom - dRA_Pix - iOL_Pix - 1, 7, 9)
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + iOL_Pix + CInt(iZR_Pix / 2) - CInt(_l / 2)
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + iOL_Pix + CInt(iZR_Pix / 2) - CInt(_l / 2)
                 Else
                     g.DrawLine(pen_d, rect_left - 20, Ly(x_iN2 - 1) + iOL_Pix + 1 - 15 - _l, rect_left - 20, rect_bottom - dRA_Pix - iOL_Pix - 3 + 15)
                     g.DrawImage(PicArrowDown, rect_left - 23, Ly(x_iN2 - 1) + iOL_Pix - 8, 7, 9)
                     g.DrawImage(PicArrowUp, rect_left - 23, rect_bottom - dRA_Pix - iOL_Pix - 1, 7, 9)
-                    m_x_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + iOLZR_Pix + 12
+                    m_y_offset = PictureBox_Result_GFX.Height - rect_bottom + dRA_Pix + iOLZR_Pix + 12
                 End If
 
                 arr_s1(4) = s
-                arr_x_offset(4) = m_y_offset
-                arr_y_offset(4) = m_x_offset
+                arr_x_offset(4) = m_x_offset
+                arr_y_offset(4) = m_y_offset
 
                 'Schrift drehen
                 g.TranslateTransform(CSng(PictureBox_Result_GFX.Width), CSng(PictureBox_Result_GFX.Height))
@@ -1334,7 +1333,7 @@ Partial Public Class frm_sytedex_main
                 'GES.MAß Maßzahl
                 s = dRC_Lges.ToString
                 _l = Len(s) * 7
-                m_y_offset = helper_x_offset - CInt(_l / 2)
+                m_x_offset = helper_x_offset - CInt(_l / 2)
 
                 'horizontale Maßkette
                 'gestr. L.
@@ -1344,7 +1343,7 @@ Partial Public Class frm_sytedex_main
 
                 g.DrawImage(PicArrowLeft, ar + 1, helper_y_offset + 97, 9, 7)
                 g.DrawImage(PicArrowRight, au - 9, helper_y_offset + 97, 9, 7)
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 85)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset + 85)
 
                 'Maß L1 links
                 g.DrawLine(pen_d, ar + iL1_Pix, helper_y_offset + 9, ar + iL1_Pix, helper_y_offset + 65)
@@ -1356,8 +1355,8 @@ Partial Public Class frm_sytedex_main
                 g.DrawLine(pen_d, ar, helper_y_offset + 60, ar + iL1_Pix, helper_y_offset + 60)
                 g.DrawImage(PicArrowRight, ar + iL1_Pix - 9, helper_y_offset + 57, 9, 7)
                 g.DrawImage(PicArrowLeft, ar + 1, helper_y_offset + 57, 9, 7)
-                m_y_offset = ar + Int(iL1_Pix / 2) - Int(_l / 2)
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 45)
+                m_x_offset = ar + Int(iL1_Pix / 2) - Int(_l / 2)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset + 45)
 
                 'Maß L2 rechts
                 s = Math.Round(dGS_L2, iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -1368,8 +1367,8 @@ Partial Public Class frm_sytedex_main
                 ' The label is centred on iL2_Pix measured back from au, while the line starts
                 ' at the L1 tick. The two agree when L1 plus L2 equals the total length.
                 ' Labels in modes 7 and 8 are always centred inside, with no fit check.
-                m_y_offset = au - Int(iL2_Pix / 2) - Int(_l / 2)
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 45)
+                m_x_offset = au - Int(iL2_Pix / 2) - Int(_l / 2)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset + 45)
             Case 8
                 helper_y_offset = helper_y_offset - 10
                 iL1_Pix = Convert.ToInt32(x_dL1 * faktor)
@@ -1385,7 +1384,7 @@ Partial Public Class frm_sytedex_main
                 ' Mode 8 rounds and formats the total the same way. Mode 7 prints it with
                 ' plain ToString.
                 _l = Len(s) * 7
-                m_y_offset = helper_x_offset - CInt(_l / 2)
+                m_x_offset = helper_x_offset - CInt(_l / 2)
 
                 'horizontale Maßkette
                 'gestr. L.
@@ -1395,7 +1394,7 @@ Partial Public Class frm_sytedex_main
 
                 g.DrawImage(PicArrowLeft, ar + 1, helper_y_offset + 97, 9, 7)
                 g.DrawImage(PicArrowRight, au - 9, helper_y_offset + 97, 9, 7)
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 85)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset + 85)
 
                 'Maß L1 links
                 g.DrawLine(pen_d, ar + iL1_Pix, helper_y_offset + 9, ar + iL1_Pix, helper_y_offset + 65)
@@ -1404,8 +1403,8 @@ Partial Public Class frm_sytedex_main
                 g.DrawLine(pen_d, ar, helper_y_offset + 60, ar + iL1_Pix, helper_y_offset + 60)
                 g.DrawImage(PicArrowRight, ar + iL1_Pix - 9, helper_y_offset + 57, 9, 7)
                 g.DrawImage(PicArrowLeft, ar + 1, helper_y_offset + 57, 9, 7)
-                m_y_offset = ar + Int(iL1_Pix / 2) - Int(_l / 2)
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 45)
+                m_x_offset = ar + Int(iL1_Pix / 2) - Int(_l / 2)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset + 45)
 
                 'Maß L2 rechts
                 s = Math.Round(x_dL2, iDec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
@@ -1413,8 +1412,8 @@ Partial Public Class frm_sytedex_main
                 g.DrawLine(pen_d, ar + iL1_Pix, helper_y_offset + 60, au, helper_y_offset + 60)
                 g.DrawImage(PicArrowLeft, ar + iL1_Pix + 1, helper_y_offset + 57, 9, 7)
                 g.DrawImage(PicArrowRight, au - 9, helper_y_offset + 57, 9, 7)
-                m_y_offset = au - Int(iL2_Pix / 2) - Int(_l / 2)
-                g.DrawString(s, font_label, Brushes.Blue, m_y_offset, helper_y_offset + 45)
+                m_x_offset = au - Int(iL2_Pix / 2) - Int(_l / 2)
+                g.DrawString(s, font_label, Brushes.Blue, m_x_offset, helper_y_offset + 45)
 
         End Select
 

@@ -30,10 +30,10 @@ Partial Public Class frm_sytedex_main
         If iRC_Mode = 7 Or iRC_Mode = 8 Then Exit Sub
         ' The blank bitmap has the picture box's current size, so it fills the box exactly.
         Dim myBitmap As New Bitmap(PictureBox_Result_GFX.Width, PictureBox_Result_GFX.Height, Imaging.PixelFormat.Format32bppArgb)
-        Dim oBmp As Graphics
-        oBmp = Graphics.FromImage(myBitmap)
-        oBmp.Clear(Color.WhiteSmoke)
-        oBmp.Dispose()
+        Dim oGraph As Graphics
+        oGraph = Graphics.FromImage(myBitmap)
+        oGraph.Clear(Color.WhiteSmoke)
+        oGraph.Dispose()
         If PictureBox_Result_GFX.Image IsNot Nothing Then PictureBox_Result_GFX.Image.Dispose()
         PictureBox_Result_GFX.Image = myBitmap
         MsgBox(sLX_MSG(52, 2), MsgBoxStyle.Information, sLX_MSG(52, 1))
