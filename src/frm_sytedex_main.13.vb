@@ -26,7 +26,7 @@ Partial Public Class frm_sytedex_main
             ' 8 inputs, blank, results heading, count, blank and table header. With iRC_ResAnz =
             ' 10 that is 26 rows, indices 0 to 25. sExp must have that many rows, or the writes
             ' throw IndexOutOfRangeException.
-            Case Is = 1 'Inverse Problem (CVM: q) by CRITERION 1
+            Case Is = 1 'Modus 1: Felder entlang einer Länge
                 'Write project parameters
                 sExp(iExpCount, 0) = "B1"
                 ' Each mode has its own title index, 13 to 20 for modes 1 to 8. Index 9 heads the
@@ -78,7 +78,7 @@ Partial Public Class frm_sytedex_main
                         sExp(iExpCount - 1, k) = Replace(sExp(iExpCount - 1, k), ".", ",") 'Comma sign
                     Next
                 Next
-                'Write INCREMENTING ORDINATES OF CVM-LINE(S)
+                'Leerzeile
                 sExp(iExpCount, 0) = "S"
                 sExp(iExpCount, 1) = ""
                 sExp(iExpCount, 2) = ""
@@ -148,7 +148,7 @@ Partial Public Class frm_sytedex_main
                 Exit Select
             ' This layout is the same as mode 1 except for the title index 14 and a six-column
             ' table "T6" that uses headers 1 to 6.
-            Case Is = 2 'Inverse Problem (CVM: Tau) by CRITERION 1
+            Case Is = 2 'Modus 2: Elemente mit Abständen
                 'Write project parameters
                 sExp(iExpCount, 0) = "B1"
                 sExp(iExpCount, 1) = sLX_Print_Project(14)
@@ -192,7 +192,7 @@ Partial Public Class frm_sytedex_main
                         sExp(iExpCount - 1, k) = Replace(sExp(iExpCount - 1, k), ".", ",") 'Comma sign
                     Next
                 Next
-                'Write INCREMENTING ORDINATES OF CVM-LINE(S)
+                'Leerzeile
                 sExp(iExpCount, 0) = "S"
                 sExp(iExpCount, 1) = ""
                 sExp(iExpCount, 2) = ""
@@ -253,7 +253,7 @@ Partial Public Class frm_sytedex_main
 
             ' Modes 3 to 6 take 7 inputs instead of 8, so they write 15 fixed rows plus one per
             ' result.
-            Case Is = 3 'Inverse Problem (CVM: q) by CRITERION 2
+            Case Is = 3 'Modus 3: Punkte am Rechteckrand
                 'Write project parameters
                 sExp(iExpCount, 0) = "B1"
                 sExp(iExpCount, 1) = sLX_Print_Project(15)
@@ -299,7 +299,7 @@ Partial Public Class frm_sytedex_main
                         sExp(iExpCount - 1, k) = Replace(sExp(iExpCount - 1, k), ".", ",") 'Comma sign
                     Next
                 Next
-                'Write INCREMENTING ORDINATES OF CVM-LINE(S)
+                'Leerzeile
                 sExp(iExpCount, 0) = "S"
                 sExp(iExpCount, 1) = ""
                 sExp(iExpCount, 2) = ""
@@ -362,7 +362,7 @@ Partial Public Class frm_sytedex_main
 
             ' Mode 4 writes the widest table, "T7", filling all seven content columns. Header
             ' index 13 labels sRC_Result(n, 12) in column 7.
-            Case Is = 4 'Inverse Problem (CVM: Tau) by CRITERION 2
+            Case Is = 4 'Modus 4: Elemente am Rechteckrand
                 'Write project parameters
                 sExp(iExpCount, 0) = "B1"
                 sExp(iExpCount, 1) = sLX_Print_Project(16)
@@ -406,7 +406,7 @@ Partial Public Class frm_sytedex_main
                         sExp(iExpCount - 1, k) = Replace(sExp(iExpCount - 1, k), ".", ",") 'Comma sign
                     Next
                 Next
-                'Write INCREMENTING ORDINATES OF CVM-LINE(S)
+                'Leerzeile
                 sExp(iExpCount, 0) = "S"
                 sExp(iExpCount, 1) = ""
                 sExp(iExpCount, 2) = ""
@@ -467,7 +467,7 @@ Partial Public Class frm_sytedex_main
 
             ' Apart from the title index 17, this layout is the same as mode 3, including header
             ' index 9 in column 6.
-            Case Is = 5 'Inverse Problem (CVM: Tau) by CRITERION 2
+            Case Is = 5 'Modus 5: Punkte in der Rechteckfläche
                 'Write project parameters
                 sExp(iExpCount, 0) = "B1"
                 sExp(iExpCount, 1) = sLX_Print_Project(17)
@@ -511,7 +511,7 @@ Partial Public Class frm_sytedex_main
                         sExp(iExpCount - 1, k) = Replace(sExp(iExpCount - 1, k), ".", ",") 'Comma sign
                     Next
                 Next
-                'Write INCREMENTING ORDINATES OF CVM-LINE(S)
+                'Leerzeile
                 sExp(iExpCount, 0) = "S"
                 sExp(iExpCount, 1) = ""
                 sExp(iExpCount, 2) = ""
@@ -572,7 +572,7 @@ Partial Public Class frm_sytedex_main
 
             ' Apart from the title index 18, this layout is the same as mode 4, including header
             ' index 13 in column 7.
-            Case Is = 6 'Inverse Problem (CVM: Tau) by CRITERION 2
+            Case Is = 6 'Modus 6: Elemente in der Rechteckfläche
                 'Write project parameters
                 sExp(iExpCount, 0) = "B1"
                 sExp(iExpCount, 1) = sLX_Print_Project(18)
@@ -616,7 +616,7 @@ Partial Public Class frm_sytedex_main
                         sExp(iExpCount - 1, k) = Replace(sExp(iExpCount - 1, k), ".", ",") 'Comma sign
                     Next
                 Next
-                'WRITE INCREMENTING ORDINATES OF CVM-LINE(S)
+                'Leerzeile
                 sExp(iExpCount, 0) = "S"
                 sExp(iExpCount, 1) = ""
                 sExp(iExpCount, 2) = ""
@@ -678,7 +678,7 @@ Partial Public Class frm_sytedex_main
             ' Mode 7 has no input heading, count row or result table. It writes the title and a
             ' blank row, then the first grid row as three label and value pairs. With an empty
             ' DGV_Results only the first two rows are written.
-            Case Is = 7 'Parameter Identification (Slope Sand Box Model)
+            Case Is = 7 'Modus 7: Goldener Schnitt
                 'Write project parameters
                 sExp(iExpCount, 0) = "B1"
                 sExp(iExpCount, 1) = sLX_Print_Project(19)
@@ -736,7 +736,7 @@ Partial Public Class frm_sytedex_main
             ' Mode 8 writes one input, then the results heading and a three-column table "T3". It
             ' has no count row and no blank row before the table, so it writes 7 fixed rows plus
             ' one per result.
-            Case Is = 8 'Parameter Identification (Spring Sand Box Model)
+            Case Is = 8 'Modus 8: Goldene Zahlenfolge
                 'Write project parameters
                 sExp(iExpCount, 0) = "B1"
                 sExp(iExpCount, 1) = sLX_Print_Project(20)
@@ -777,7 +777,7 @@ Partial Public Class frm_sytedex_main
                 sExp(iExpCount, 6) = ""
                 sExp(iExpCount, 7) = ""
                 iExpCount += 1
-                'WRITE INCREMENTING ORDINATES OF CVM-LINE(S)
+                'Leerzeile
                 sExp(iExpCount, 0) = "S"
                 sExp(iExpCount, 1) = ""
                 sExp(iExpCount, 2) = ""

@@ -307,7 +307,7 @@ Partial Public Class frm_sytedex_main
     End Sub
 
     Private Sub Berechnung_01()
-        'Öffnen der Gebäude für unterschiedliche Erdgeschosskonfigurationen für Häuser in offener Bauweise 
+        'Modus 1: Felder entlang einer Länge
 
         dRC_Lges = Val(sInput(iRC_Mode, 1))
         dRC_Tmin = Val(sInput(iRC_Mode, 2))

@@ -74,7 +74,7 @@ Partial Public Class frm_sytedex_main
 
                                     'Checken auf gleiche Werte für RA1 min und max 
                                     'bzw. auf RA2 min und max
-                                    'z.B. RC_Reactor mit: 
+                                    'z.B. mit: 
                                     'L_ges:7900 ; LO1_min:500 ; LO1_max:500 ; LO_TSW:50 ; 
                                     'LA1_min:0 ; LA1_max:0 ; LA2_min:0 ; LA2_max:0 ;
                                     iFlag_RA1minmax = 0
@@ -93,7 +93,7 @@ Partial Public Class frm_sytedex_main
                                     ' all edges 0, both are 7900.
                                     dRC_Lmax = dRC_Lges - dRC_RA1min - dRC_RA2min
 
-                                    'Anzahl der Brennelemente in Spanne Anz_min, Anz_max
+                                    'Anzahl der Elemente in Spanne Anz_min, Anz_max
                                     dRC_Anzmin = 2
                                     ' Starting at 2 keeps i - 1 at least 1, so the gap division
                                     ' never divides by zero. Example: 7900 / 500 gives at most 15
@@ -124,7 +124,7 @@ Partial Public Class frm_sytedex_main
                                             '+++++++++++++++ die eigentliche Berechnung ++++++++++++++
                                             Dim iZaehler As Integer = 0
                                             iRC_ResAnz = 0
-                                            For i = dRC_Anzmin To dRC_Anzmax            'i = Anzahl Brennstäbe
+                                            For i = dRC_Anzmin To dRC_Anzmax            'i = Anzahl Elemente
                                                 For j = dRC_jStart To dRC_OLmax Step dRC_TSW    'j = 1. Länge
 
                                                     iZaehler = iZaehler + 1
@@ -166,9 +166,9 @@ Partial Public Class frm_sytedex_main
 
                                                             '++++++++++++++++++
                                                             If iRC_ResAnz < 99999 Then iRC_ResAnz = iRC_ResAnz + 1
-                                                            'Ergebnis A kommt in Tabelle "RC-Reactor_OL"
+                                                            'Ergebnis A kommt in die Spalte "n x OL"
                                                             sRC_Result(iRC_ResAnz, 0) = i.ToString & " x " & j.ToString
-                                                            'Ergebnis B kommt in Tabelle "RC-Reactor_LZR"
+                                                            'Ergebnis B kommt in die Spalte "m x ZR"
                                                             sRC_Result(iRC_ResAnz, 1) = (i - 1).ToString & " x " & dRC_LZR.ToString
                                                             '== fester Wert ==
 

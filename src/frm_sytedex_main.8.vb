@@ -1,8 +1,5 @@
 Imports System.Drawing.Drawing2D
 Imports System.Drawing.Imaging
-Imports dr = System.Drawing.Rectangle
-Imports da = System.Drawing.Bitmap
-Imports si = System.Drawing.Size
 Imports System.Runtime.InteropServices
 
 
@@ -101,7 +98,7 @@ Partial Public Class frm_sytedex_main
         iRC_ResAnzTmp = 0
         'Schleife von anz1
         For dRC_L_OR09_anz1 As Decimal = dRC_Anzmin To dRC_Anzmax Step 1
-            'Schleife für die Lücken
+            'Schleife für die Elementlänge OL
             For dRC_LZ As Decimal = dRC_jStart To dRC_OLmax Step dRC_TSW
 
                 dRC_LSumme = dRC_L_OR09_anz1 * dRC_LZ
@@ -195,8 +192,8 @@ Partial Public Class frm_sytedex_main
                 sRC_Result(iRC_ResAnz, 7) = iRC_n2.ToString  'anz2
                 sRC_Result(iRC_ResAnz, 8) = (dRC_Result(i1, 0) - 1).ToString  'anz1-1
                 sRC_Result(iRC_ResAnz, 9) = (iRC_n2 - 1).ToString 'anz2-1
-                sRC_Result(iRC_ResAnz, 10) = dRC_Result(i1, 1).ToString 'Large 1 Maß
-                sRC_Result(iRC_ResAnz, 11) = dRC_Result(i1, 2).ToString 'Large 2 Maß
+                sRC_Result(iRC_ResAnz, 10) = dRC_Result(i1, 1).ToString 'OL
+                sRC_Result(iRC_ResAnz, 11) = dRC_Result(i1, 2).ToString 'ZR
                 Select Case iRC_Mode
                     Case 4
                         ' Mode 4 counts objects around the frame edge, and mode 6 counts a full

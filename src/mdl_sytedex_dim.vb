@@ -6,9 +6,9 @@ Module mdl_sytedex_dim
 #Region " Dim Section with language independent variables for the calculator and the print preview "
 
 #Region "Dim Definitions for the Calculator"
-    Public iTB_Selected As Integer       '1=RAges 2=RA12 3=RA1 4=RA2 6=Input Parameter
+    Public iTB_Selected As Integer       '1=Projekt 2=Einstellungen 3=Hilfe (Leiste unter der Titelzeile)
     Public sLangOld As String
-    Public iRC_Mode As Integer    ' iRC_Mode = 0: RC (Root-cause)   iRC_Mode = 1: BS (Back-Stepping)   iRC_Mode = 2: PO (Printel-Optimierung)
+    Public iRC_Mode As Integer    ' Rechenmodus 1 bis 6 (Buttons 1 bis 6), 7: Goldener Schnitt, 8: Goldene Zahlenfolge
     Public bCalcExit As Boolean
     Public iRC_ErrNr As Integer
     ''' <summary>
@@ -48,8 +48,8 @@ Module mdl_sytedex_dim
     Public dRC_kStart As Decimal
     Public dRC_LSumme As Decimal
     '>>> Neu
-    Public iFlag_RA1minmax As Integer       ' 1 : RA1 = RAm  2 : RA1 = RAM
-    Public iFlag_RA2minmax As Integer       ' 1 : RA2 = RAm  2 : RA2 = RAM
+    Public iFlag_RA1minmax As Integer       ' 1 : RA1 min = RA1 max, sonst 0
+    Public iFlag_RA2minmax As Integer       ' 2 : RA2 min = RA2 max, sonst 0
     Public iFlag_RAXminmax As Integer
     Public iRC_n2 As Integer
     Public sRC_TempResult As String
